@@ -1,0 +1,62 @@
+Partial Class FormConfig
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Friend WithEvents ButtonSave As System.Windows.Forms.Button
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPageNormal As System.Windows.Forms.TabPage
+    Friend WithEvents CheckBoxPayForOrthers As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelLanguage As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxLanguage As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TabPagePrint As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBoxTicket As System.Windows.Forms.GroupBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxPRINT_PREVIEW As System.Windows.Forms.CheckBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxCashDrawer As System.Windows.Forms.ComboBox
+    Friend WithEvents TabPageCustomer As System.Windows.Forms.TabPage
+    Friend WithEvents PanelHead As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxFoot3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxFoot2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxFoot1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPhone As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxFax As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxRegion As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxCity As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxAdress As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPostalCode As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxTaxNo As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxCompanyName As System.Windows.Forms.TextBox
+    Friend WithEvents TabPageREG As System.Windows.Forms.TabPage
+    Friend WithEvents TextBoxREG_Name As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxREG_Key As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxREG_ID As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxDate As System.Windows.Forms.ComboBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents LabelDate As System.Windows.Forms.Label
+    Friend WithEvents ButtonCancel As System.Windows.Forms.Button
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxTicketLang3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxTicketLang2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxTicketLang1 As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBoxRestaurant As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPageNetDB As System.Windows.Forms.TabPage
+    Friend WithEvents OpenFileDialogNet As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ButtonSetNet As System.Windows.Forms.Button
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents LabelDBname As System.Windows.Forms.RichTextBox
+    Friend WithEvents TabPageDBAdmin As System.Windows.Forms.TabPage
+    Friend WithEvents ButtonBack As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxDBbakList As System.Windows.Forms.ComboBox
+    Friend WithEvents ButtonRestore As System.Windows.Forms.Button
+    Friend WithEvents DBnameTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents ButtonDelFile As System.Windows.Forms.Button
+    Friend WithEvents TabPageDBbackup As System.Windows.Forms.TabPage
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents ButtonReset As System.Windows.Forms.Button
+#End Region
+End Class

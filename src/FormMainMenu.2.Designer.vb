@@ -1,0 +1,51 @@
+Partial Class FormMainMenu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents OrdersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 进货ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 库存ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 商品列表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 类别列表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 设置ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 日报表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 月报表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 客户ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 客户列表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 开单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 历史纪录补单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 内部报表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 挂单列表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OrderingMainBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents NorthwindDataSet As EVLEDOR.NorthwindDataSet
+    Friend WithEvents OrderingMainTableAdapter As EVLEDOR.NorthwindDataSetTableAdapters.OrderingMainTableAdapter
+    Friend WithEvents CustomersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CustomersTableAdapter As EVLEDOR.NorthwindDataSetTableAdapters.CustomersTableAdapter
+    Friend WithEvents OrderingMainDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DEBUGToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoginToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents 数据备份ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 帮助ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 帮助ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 注册ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 关于ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 代金券管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 身份管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 商品入仓ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 入仓退货ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 商品调拨ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 商品报废ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 还款管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 系统初始化ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 交班结算ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 数据汇总及利润盘点统计ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 销售排行榜ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 商品进销存统计明细表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 业务员销售业绩统计表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

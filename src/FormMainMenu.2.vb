@@ -1,0 +1,4 @@
+Partial Public Class FormMainMenu
+    Inherits System.Windows.Forms.Form
+
+End Class

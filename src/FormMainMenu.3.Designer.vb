@@ -1,0 +1,51 @@
+Partial Class FormMainMenu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 库存报警采购计划ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 锁定系统ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 访问主页ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 技术支持ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButtonSale As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonBuy As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonProduct As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonQu As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonClient As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonFinancial As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonConfig As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents 应收应付ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabelEmployee As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabelDatetime As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TimerDatetime As System.Windows.Forms.Timer
+    Friend WithEvents 设置背景ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileDialogIMG As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ToolStripButtonES As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonExit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCHS As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 费用及收入ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 债务债权ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProductToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 财务ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LenguageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EspañolToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 中文ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 退出ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 类别销售排行榜ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 法语FrançaisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 联络我们ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 打印条形码ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripWindowStatus As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents FormFormOrdersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FormOrderingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FormPayForOrthersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

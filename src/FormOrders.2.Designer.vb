@@ -1,0 +1,64 @@
+Partial Class FormOrders
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonPay As System.Windows.Forms.Button
+    Friend WithEvents ButtonEsc As System.Windows.Forms.Button
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Button0 As System.Windows.Forms.Button
+    Friend WithEvents ButtonP As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents Order_Subtotals_DayBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents QuantityTotalLabel1 As System.Windows.Forms.Label
+    Friend WithEvents SubtotalLabel1 As System.Windows.Forms.Label
+    Friend WithEvents PanelFuncion As System.Windows.Forms.Panel
+    Friend WithEvents ButtonPrintAuto As System.Windows.Forms.Button
+    Friend WithEvents ButtonPrintF As System.Windows.Forms.Button
+    Friend WithEvents ButtonReturn As System.Windows.Forms.Button
+    Friend WithEvents ButtonCustomer As System.Windows.Forms.Button
+    Friend WithEvents ButtonClose As System.Windows.Forms.Button
+    Friend WithEvents ButtonMenu As System.Windows.Forms.Button
+    Friend WithEvents OPOSPOSPrinter1 As AxOposPOSPrinter_1_9_Lib.AxOPOSPOSPrinter
+    Friend WithEvents ButtonRemove As System.Windows.Forms.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents VouchersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents VouchersTableAdapter As EVLEDOR.NorthwindDataSetTableAdapters.VouchersTableAdapter
+    Friend WithEvents OrderDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents UserCodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OrderDetailsProductsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TextBoxProductID As System.Windows.Forms.TextBox
+    Friend WithEvents VouchersTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents UnitsInStockTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Order_Qry_TotalBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Order_Qry_TotalTableAdapter As EVLEDOR.NorthwindDataSetTableAdapters.Order_Qry_TotalTableAdapter
+    Friend WithEvents Order_Qry_TotalDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QuantityTotal As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn27 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductID9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn29 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UnitsOnOrderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DiscountTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MarketingNOTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CustomersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CustomersTableAdapter As EVLEDOR.NorthwindDataSetTableAdapters.CustomersTableAdapter
+    Friend WithEvents TaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CustomersNameBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CustomersNameTableAdapter As EVLEDOR.NorthwindDataSetTableAdapters.CustomersNameTableAdapter
+    Friend WithEvents StatusStripOrders As System.Windows.Forms.StatusStrip
+    Friend WithEvents MsgToolStripStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabelOrders As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabelPrn As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ButtonSave As System.Windows.Forms.Button
+    Friend WithEvents TimerFindCustomer As System.Windows.Forms.Timer
+    Friend WithEvents PanelTitle As System.Windows.Forms.Panel
+    Friend WithEvents CusDiscountTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OPOSCashDrawer1 As AxOposCashDrawer_1_9_Lib.AxOPOSCashDrawer
+    Friend WithEvents CompanyNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ConsumerOnOrderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBoxDiscunt As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxDiscunt As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxEmploye As System.Windows.Forms.TextBox
+    Friend WithEvents OrdersBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class FormOrders
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents OrdersBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents StatusComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CustomerIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OrderIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AlbaranIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FacturaIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PanelPay As System.Windows.Forms.Panel
+    Friend WithEvents ButtonPayOk As System.Windows.Forms.Button
+    Friend WithEvents ButtonPayCancel As System.Windows.Forms.Button
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButtonVouchers As System.Windows.Forms.RadioButton
+    Friend WithEvents VipDiscountTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxOthers As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxChange As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonOthers As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonVISA As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonCash As System.Windows.Forms.RadioButton
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPay As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxTotal As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxVISA As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxTTOTAL As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonCajon As System.Windows.Forms.Button
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents CheckBoxPrnA4 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxRemark As System.Windows.Forms.TextBox
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents PanelA4 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBoxA4Alb As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxA4Fac As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxA4Ped As System.Windows.Forms.RadioButton
+    Friend WithEvents DateTimePickerRequiredDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class FormPurchase
+    Inherits System.Windows.Forms.Form
+
+End Class
