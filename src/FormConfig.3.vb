@@ -357,7 +357,7 @@ Partial Public Class FormConfig
         End
     End Sub
 
-    Private Sub DBnameTextBox_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub DBnameTextBox_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DBnameTextBox.DragDrop
 
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             ' TryCast yields Nothing when the data is not a string array, and the Else branch then
@@ -375,7 +375,7 @@ Partial Public Class FormConfig
         End If
     End Sub
 
-    Private Sub DBnameTextBox_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub DBnameTextBox_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DBnameTextBox.DragEnter
 
         ' Or evaluates both checks. Either text or dropped files allow a copy.
         If e.Data.GetDataPresent(DataFormats.Text) Or e.Data.GetDataPresent(DataFormats.FileDrop) Then

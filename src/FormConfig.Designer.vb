@@ -1332,6 +1332,7 @@ Partial Class FormConfig
 		'
 		'DBnameTextBox
 		'
+		Me.DBnameTextBox.AllowDrop = True
 		Me.DBnameTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.DBnameTextBox.Location = New System.Drawing.Point(16, 37)
 		Me.DBnameTextBox.Name = "DBnameTextBox"

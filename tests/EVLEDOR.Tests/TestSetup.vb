@@ -4,8 +4,10 @@ Imports System.IO
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Module TestSetup
-    ''' <summary>Copies the shipped blank database (Data\reset.den) to a new folder and points the program at it.</summary>
+    ''' <summary>Settings back to their defaults; the shipped blank database (Data\reset.den) copied to a new folder,
+    ''' and the program pointed at it.</summary>
     Public Function FreshDatabase() As String
+        EVLEDOR.My.MySettings.Default.Reset()
         Dim dir As String = Path.Combine(Path.GetTempPath(), "evledor-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Dim db As String = Path.Combine(dir, "data.mdb")
@@ -14,3 +16,28 @@ Public Module TestSetup
         Return db
     End Function
 End Module
+
+''' <summary>Answers the program's message boxes while a test runs (a MsgBox would block it) and keeps their texts.</summary>
+Public Class MessageBoxes
+    Public Shared ReadOnly Texts As New List(Of String)
+    Private Shared Answer As DialogResult
+    Private Shared WithEvents Watch As Timer
+
+    Public Shared Sub AnswerWith(ByVal result As DialogResult)
+        Texts.Clear()
+        Answer = result
+        If Watch Is Nothing Then Watch = New Timer With {.Interval = 50}
+        Watch.Start()
+    End Sub
+
+    Private Shared Sub Watch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watch.Tick
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Texts.Add(CStr(text.GetValue(f)))
+                f.DialogResult = Answer
+                Exit For
+            End If
+        Next
+    End Sub
+End Class
