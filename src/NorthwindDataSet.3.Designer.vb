@@ -2,7 +2,7 @@ Partial Public Class NorthwindDataSet
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableCategories = CType(MyBase.Tables("Categories"),CategoriesDataTable)
         If (initTable = true) Then
             If (Not (Me.tableCategories) Is Nothing) Then

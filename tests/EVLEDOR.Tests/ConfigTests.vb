@@ -13,6 +13,7 @@ Public Class ConfigTests
         FreshDatabase()
         Dim f = OpenConfig()
         MessageBoxes.AnswerWith(DialogResult.OK)
+        f.TabControl1.SelectedTab = f.TabPageREG
         f.TextBoxREG_Name.Text = "B12345678"
         f.TextBoxREG_Key.Text = "12345678"
         f.ButtonREG.PerformClick()
@@ -36,6 +37,7 @@ Public Class ConfigTests
         EVLEDOR.My.MySettings.Default.IamSuke = False
         Dim f = OpenConfig()
         MessageBoxes.AnswerWith(DialogResult.OK)
+        f.TabControl1.SelectedTab = f.TabPageREG
         f.TextBoxREG_Name.Text = "B12345678"
         f.TextBoxREG_Key.Text = "ABCDEFGHIJKLMNOP"
         f.ButtonREG.PerformClick()
@@ -55,6 +57,7 @@ Public Class ConfigTests
         Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Bakup"))
         Dim f = OpenConfig()
         MessageBoxes.AnswerWith(DialogResult.OK)
+        f.TabControl1.SelectedTab = f.TabPageDBAdmin
         Dim before = File.ReadAllBytes(db)
         f.ButtonBack.PerformClick()
         Dim made = f.ComboBoxDBbakList.Items.Cast(Of String).OrderByDescending(Function(n) File.GetLastWriteTime(Path.Combine(Application.StartupPath, "Bakup", n))).First()
@@ -87,6 +90,7 @@ Public Class ConfigTests
             box.Checked = False
         Next
         f.CheckBoxShangpin.Checked = True
+        f.TabControl1.SelectedTab = f.TabPageDBbackup
         f.ButtonClearDates.PerformClick()
         products.Fill(data.Products)
         customers.Fill(data.Customers)
