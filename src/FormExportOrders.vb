@@ -73,11 +73,12 @@ Public Class FormExportOrders
     End Sub
 
     Private Sub PrintTicketChn()
+        Dim row As DataGridViewRow = OrdersDataGridView.CurrentRow
         Dim tel As String
-        Dim ticketFactura As String
-        Dim ticketFecha As String
-        Dim sNumOrdenT As String
-        Dim ticketTotal As String
+        Dim ticketFactura As String = IIf(Val(row.Cells("FacturaID").Value.ToString) > 0, row.Cells("FacturaID").Value.ToString, "")
+        Dim ticketFecha As String = row.Cells("OrderDate").Value.ToString
+        Dim sNumOrdenT As String = row.Cells("listOrderID").Value.ToString
+        Dim ticketTotal As String = FormatNumber(row.Cells("SubtotalRRR").Value, 2)
         Dim tmp As String
 
         Dim ticket_entraga As String = "Entraga"
@@ -283,7 +284,7 @@ Public Class FormExportOrders
                 ' A positive FacturaID names the file "<OrderID>- Fac <FacturaID>.txt", otherwise
                 ' "<OrderID>- Alb <AlbaranID>.txt". For example, order 120 with invoice 45 gives
                 ' "120- Fac 45.txt". A file with the same name is overwritten.
-                If OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("FacturaID").Value > 0 Then
+                If Val(OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("FacturaID").Value.ToString) > 0 Then
                     My.Computer.FileSystem.WriteAllText("导出单据\" & OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("listOrderID").Value & "- Fac " & OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("FacturaID").Value & ".txt", strOutputData, False)
                 Else
                     My.Computer.FileSystem.WriteAllText("导出单据\" & OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("listOrderID").Value & "- Alb " & OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("AlbaranID").Value & ".txt", strOutputData, False)
