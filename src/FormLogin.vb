@@ -171,6 +171,19 @@ Public Class FormLogin
             Thread.CurrentThread.CurrentUICulture = New CultureInfo("")
         End Try
         InitializeComponent()
+        For Each c As Control In GroupBox1.Controls
+            For Each b As Binding In c.DataBindings
+                AddHandler b.Format, AddressOf Rights_Format
+            Next
+        Next
+    End Sub
+
+    ' The rights boxes are bound by CheckState to the Config table's Boolean columns; Mono's Binding does not turn a
+    ' Boolean into a CheckState as .NET's does, and stops filling the remaining boxes.
+    Private Sub Rights_Format(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.DesiredType Is GetType(CheckState) Then
+            If e.Value Is DBNull.Value Then e.Value = CheckState.Indeterminate Else e.Value = IIf(e.Value, CheckState.Checked, CheckState.Unchecked)
+        End If
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

@@ -74,7 +74,7 @@ Public Class FormMain
                 FormCustomer.Show()
             Case Keys.F4
             Case Keys.F5
-                FormHide.Show()
+                FormReportNew.Show()
             Case Keys.F6
                 OpenTable()
             Case Keys.F7
@@ -115,7 +115,7 @@ Public Class FormMain
     End Sub
 
     Private Sub ButtonClearTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        FormOrders3.Show()
+        FormOrders.Show()
     End Sub
 
     Private Sub ButtonCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -123,11 +123,11 @@ Public Class FormMain
     End Sub
 
     Private Sub ButtonReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        FormReport.Show()
+        FormReportNew.Show()
     End Sub
 
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        FormHide.Show()
+        FormReportNew.Show()
     End Sub
 
     Private Sub OrderingMainDataGridView_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles OrderingMainDataGridView.CellMouseClick
