@@ -82,4 +82,8 @@ xy:
 
         End Try
     End Sub
+
+    Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
+        Me.Close()
+    End Sub
 End Class

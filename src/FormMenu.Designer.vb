@@ -383,6 +383,7 @@ Partial Class FormMenu
         'ToolStripTextBoxFind
         '
         Me.ToolStripTextBoxFind.Name = "ToolStripTextBoxFind"
+        Me.ToolStripTextBoxFind.TextBox.MinimumSize = New System.Drawing.Size(100, 0) ' Mono lays a ToolStripTextBox out at the width of its text
         Me.ToolStripTextBoxFind.Size = New System.Drawing.Size(100, 25)
         '
         'ToolStripButtonFind
@@ -840,6 +841,7 @@ Partial Class FormMenu
         '
         'ProductsDataGridView
         '
+        Me.ProductsDataGridView.AllowUserToAddRows = False ' Mono's grid adds blank products when a Fill resets it under the new-row line; the navigator adds rows
         Me.ProductsDataGridView.AllowUserToOrderColumns = True
         Me.ProductsDataGridView.AllowUserToResizeRows = False
         Me.ProductsDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _

@@ -35,7 +35,7 @@ Public Class FormMenu
         BindingNavigatorAddNewItem.Enabled = ButtonSave.Enabled
         BindingNavigatorDeleteItem.Enabled = ButtonSave.Enabled
         GroupBoxPruEdit.Enabled = ButtonSave.Enabled
-        ProductsDataGridView.ReadOnly = ButtonSave.Enabled
+        ProductsDataGridView.ReadOnly = Not ButtonSave.Enabled
         ButtonStock.Enabled = ButtonSave.Enabled
     End Sub
     Private Sub ProductsDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProductsDataGridView.CellDoubleClick
@@ -48,7 +48,7 @@ Public Class FormMenu
         ProductsDataGridView.Focus()
     End Sub
     Private Sub ButtonHide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHide.Click
-        ProductsDataGridView.CancelEdit()
+        ProductsBindingSource.CancelEdit()
         GroupBoxPruEdit.Hide()
         ProductsDataGridView.Focus()
     End Sub
@@ -123,9 +123,9 @@ Public Class FormMenu
         Dim QuantityTotal As Integer = 0
         Dim QuantityStockT As Integer
         Dim QuantityOrderT As Double
-        ' The bound stops one short of RowCount, so the grid's last row is left out of every
-        ' total; that row is the placeholder for a new record when the grid shows one.
-        For i = 0 To ProductsDataGridView.RowCount - 2
+        ' Every grid row is summed: the grid shows no placeholder row for a new record
+        ' (AllowUserToAddRows is off).
+        For i = 0 To ProductsDataGridView.RowCount - 1
             ' All three cells are read before any sum changes, so a row with a DBNull or
             ' unconvertible cell is skipped whole rather than half counted.
             Try
@@ -183,7 +183,7 @@ Public Class FormMenu
         End If
     End Sub
     Private Sub ButtonS1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonS1.Click
-        ButtonSave.PerformClick()
+        ProductsBindingNavigatorSaveItem.PerformClick()
     End Sub
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
         Me.Close()

@@ -102,7 +102,7 @@ FROM (Purchase o LEFT JOIN (SELECT OrderID, SUM(Quantity) AS QuantityTotal, SUM(
 INSERT INTO [Config] (UserID, UserPW, OrderList, [Config], ReportDay, ReportMonth, ReportHide, [Language], DelDB, EditCustomer, EditProduct)
     VALUES ('admin', 'admin', 1, 1, 1, 1, 1, 'zh', 1, 1, 1);
 INSERT INTO [String] (LanguageName, LanguageString) VALUES ('中文', 'zh'), ('Español', 'es-ES'), ('Français', 'fr-FR'), ('English', 'en'), ('繁體中文', 'zh-TW');
-INSERT INTO Customers (CustomerID, CompanyName, Discount, ConsumerOnOrder, ConsumerOnPurchase) VALUES ('1', '散客', 1, 0, 0), ('2', '供应商', 1, 0, 0);
+INSERT INTO Customers (CustomerID, CompanyName, Discount, ConsumerOnOrder, ConsumerOnPurchase, [Order]) VALUES ('1', '散客', 1, 0, 0, 1), ('2', '供应商', 1, 0, 0, 0);
 -- A closed empty order and purchase, as the write-off leaves them (InsertQuery), so that the numbers the forms give
 -- new orders (the highest loaded OrderID + 1) start at 2.
 INSERT INTO Orders (OrderID, OrderDate, Final, Del, Status) VALUES (1, date('now', 'localtime') || ' 00:00:00', '1', '1', '未开单');
