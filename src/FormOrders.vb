@@ -10,6 +10,43 @@ Imports AxOPOSPOSPrinter_1_9_Lib
 Partial Public Class FormOrders
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    ''' <summary>
+    ''' After InitializeComponent, for Mono's data binding: the detail BindingSources get their
+    ''' relation back (Mono clears DataMember when DataSource is set after it), an empty
+    ''' RequiredDate shows as now (on Mono a DBNull date stops the other fields of the order from
+    ''' being shown), and what the code writes into a bound box goes into the row at once (Mono's
+    ''' Validate and EndEdit do not take it from the box). The ticket grid is bound after Load
+    ''' (Timer1): bound while the lines load, Mono's grid adds empty lines; and it has no new-row
+    ''' line (Mono's goes wrong after the first line), the form keeps an empty line instead (NewLine).
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        Order_DetailsBindingSource.DataMember = "OrdersOrder Details"
+        Order_Qry_TotalBindingSource.DataMember = "Orders_Order Qry Total"
+        Order_DetailsDataGridView.DataSource = Nothing
+        Order_DetailsDataGridView.AllowUserToAddRows = False
+        DateTimePickerRequiredDate.DataBindings(0).NullValue = Now
+        BindOnChange(Me)
+    End Sub
+
+    Private Sub BindOnChange(ByVal parent As Control)
+        For Each c As Control In parent.Controls
+            For Each b As Binding In c.DataBindings
+                b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+            Next
+            BindOnChange(c)
+        Next
+    End Sub
+
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 

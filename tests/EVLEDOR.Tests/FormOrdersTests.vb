@@ -1,0 +1,194 @@
+Imports EVLEDOR
+Imports EVLEDOR.NorthwindDataSetTableAdapters
+
+''' <summary>
+''' The sale screen FormOrders: ticket lines, pay panel, saving, vouchers, held orders.
+''' Products A1 (10.00) and B2 (5.00) are added to a fresh database for each test.
+''' </summary>
+Public Class FormOrdersTests
+
+    Private Function NewData() As NorthwindDataSet
+        FreshDatabase()
+        Dim ds As New NorthwindDataSet
+        For Each p As Object() In {New Object() {"A1", "Apple", 10}, New Object() {"B2", "Bread", 5}}
+            Dim r As DataRow = ds.Products.NewRow()
+            r("UserCode") = p(0)
+            r("ProductName") = p(1)
+            r("UnitPrice") = p(2)
+            r("Discount") = 0
+            r("Tax") = 0
+            ds.Products.Rows.Add(r)
+        Next
+        Call New ProductsTableAdapter().Update(ds.Products)
+        Return ds
+    End Function
+
+    ''' <summary>Types text into a grid cell as a cashier does: edit, type, leave.</summary>
+    Private Sub TypeCell(ByVal g As DataGridView, ByVal col As String, ByVal row As Integer, ByVal text As String)
+        g.CurrentCell = g(col, row)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EndEdit()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A sale window, once its one-shot Timer1 has run after Load.</summary>
+    Private Function Open() As FormOrders
+        Dim f As New FormOrders
+        f.Show()
+        Do While f.Timer1.Enabled
+            Application.DoEvents()
+        Loop
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' A sale window with A1 typed by code (quantity 2) and B2 picked in the product list (the
+    ''' FormProduct hand-off through id_from_nemu and Timer2): total 25.00.
+    ''' </summary>
+    Private Function OpenSale() As FormOrders
+        Dim f As FormOrders = Open()
+        Dim g As DataGridView = f.Order_DetailsDataGridView
+        ' The cursor waits on the empty line at the end of the ticket.
+        TypeCell(g, "ProductID_Orders", g.RowCount - 1, "A1")
+        TypeCell(g, "Quantity_Orders", 0, "2")
+        f.id_from_nemu = "B2"
+        f.Rowid_from_nemu = g.CurrentCell.RowIndex
+        f.Timer2.Enabled = True
+        Do While f.Timer2.Enabled
+            Application.DoEvents()
+        Loop
+        Return f
+    End Function
+
+    ''' <summary>Answers the next dialogs in turn: an InputBox gets the text, a message box is closed.</summary>
+    Private Sub Answer(ByVal ParamArray texts() As String)
+        Dim k As Integer = 0
+        Dim last As Form = Nothing
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms
+                                   If d.Modal And d IsNot last Then
+                                       last = d
+                                       For Each c As Control In d.Controls
+                                           If TypeOf c Is TextBox Then c.Text = texts(k)
+                                       Next
+                                       If d.AcceptButton IsNot Nothing Then d.AcceptButton.PerformClick() Else d.Close()
+                                       k += 1
+                                       If k = texts.Length Then t.Stop()
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>The saved orders (beyond the blank database's opening order 1), by number, with all lines.</summary>
+    Private Function SavedOrders(Optional ByRef lines As NorthwindDataSet.Order_DetailsDataTable = Nothing) As DataRow()
+        Dim ds As New NorthwindDataSet
+        Call New OrdersTableAdapter().Fill(ds.Orders)
+        Call New Order_DetailsTableAdapter().Fill(ds.Order_Details)
+        lines = ds.Order_Details
+        Return ds.Orders.Select("OrderID > 1", "OrderID")
+    End Function
+
+    <Fact>
+    Public Sub CashSaleIsSavedPaidWithItsLinesAndNumber()
+        NewData()
+        Dim f As FormOrders = OpenSale()
+        Assert.Equal(FormatNumber000(25), f.SubtotalLabel1.Text)
+        f.ButtonClose.PerformClick()
+        Assert.True(f.PanelPay.Visible)
+        f.TextBoxPay.Text = "30"
+        Assert.Equal(FormatNumber000(5), f.TextBoxChange.Text)
+        f.ButtonPayOk.PerformClick()
+
+        Dim details As NorthwindDataSet.Order_DetailsDataTable = Nothing
+        Dim saved() As DataRow = SavedOrders(details)
+        Assert.Equal(1, saved.Length)
+        Dim o As DataRow = saved(0)
+        Assert.Equal("已结账", o("Status"))
+        Assert.Equal(25D, CDec(o("SubTotal")))
+        Assert.Equal(25D, CDec(o("Cash")))
+        Assert.True(Val("" & o("FacturaID")) > 0 Or Val("" & o("AlbaranID")) > 0)
+        Dim lines() As DataRow = details.Select("OrderID = " & o("OrderID"), "Quantity DESC")
+        Assert.Equal(2, lines.Length)
+        Assert.Equal("A1", lines(0)("UserCode"))
+        Assert.Equal(2.0, CDbl(lines(0)("Quantity")))
+        Assert.Equal("B2", lines(1)("UserCode"))
+        Assert.Equal(1.0, CDbl(lines(1)("Quantity")))
+    End Sub
+
+    <Fact>
+    Public Sub VisaAndCashSplitTheTender()
+        NewData()
+        Dim f As FormOrders = OpenSale()
+        f.ButtonClose.PerformClick()
+        f.RadioButtonVISA.Checked = True
+        Assert.Equal(FormatNumber000(25), f.TextBoxVISA.Text)
+        f.TextBoxVISA.Text = "10"
+        f.TextBoxPay.Text = "20"
+        Assert.Equal(FormatNumber000(5), f.TextBoxChange.Text)
+        f.ButtonPayOk.PerformClick()
+
+        Dim o As DataRow = SavedOrders()(0)
+        Assert.Equal(10D, CDec(o("VISA")))
+        Assert.Equal(15D, CDec(o("Cash")))
+        ' A card payment always gets an invoice number.
+        Assert.True(Val("" & o("FacturaID")) > 0)
+    End Sub
+
+    <Fact>
+    Public Sub AVoucherPaysOnlyOnce()
+        Dim ds As NorthwindDataSet = NewData()
+        Dim v As DataRow = ds.Vouchers.NewRow()
+        v("Cash") = 10
+        v("Final") = "0"
+        ds.Vouchers.Rows.Add(v)
+        Dim vta As New VouchersTableAdapter
+        vta.Update(ds.Vouchers)
+        vta.Fill(ds.Vouchers)
+        Dim id As String = ds.Vouchers.Rows(0)("VouchersID")
+
+        Dim f As FormOrders = OpenSale()
+        f.ButtonClose.PerformClick()
+        Answer(id)
+        f.RadioButtonVouchers.Checked = True
+        f.TextBoxPay.Text = "15"
+        Assert.Equal(FormatNumber000(0), f.TextBoxChange.Text)
+        f.ButtonPayOk.PerformClick()
+
+        f = OpenSale()
+        f.ButtonClose.PerformClick()
+        ' The voucher is used up: the number is asked, then a message box says so.
+        Answer(id, "")
+        f.RadioButtonVouchers.Checked = True
+        f.TextBoxPay.Text = "25"
+        Assert.Equal(FormatNumber000(0), f.TextBoxChange.Text)
+        f.ButtonPayOk.PerformClick()
+
+        Dim o() As DataRow = SavedOrders()
+        Assert.Equal(10D, CDec(o(0)("Vouchers")))
+        Assert.Equal(id, o(0)("VouchersID"))
+        Assert.Equal(0D, CDec(o(1)("Vouchers")))
+        vta.Fill(ds.Vouchers)
+        Assert.Equal("1", ds.Vouchers.Rows(0)("Final"))
+    End Sub
+
+    <Fact>
+    Public Sub AHeldOrderReopensWithItsLines()
+        NewData()
+        Dim f As FormOrders = OpenSale()
+        f.Close()
+        Dim o As DataRow = SavedOrders()(0)
+        Assert.Equal("服务中", o("Status"))
+
+        Ordering_customer_id = o("OrderID")
+        f = Open()
+        Assert.Equal(0, Ordering_customer_id)
+        Assert.Equal(2, f.NorthwindDataSet.Order_Details.Select("ProductID IS NOT NULL AND OrderID = " & o("OrderID")).Length)
+        Assert.Equal(FormatNumber000(25), f.SubtotalLabel1.Text)
+        f.Close()
+    End Sub
+
+End Class
