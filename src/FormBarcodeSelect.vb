@@ -6,6 +6,7 @@ Imports System.Drawing.Printing
 ''' </summary>
 Public Class FormBarcodeSelect
 
+    ' Code 39 characters and, three hex digits each, their nine bars and spaces (1 = wide).
     Private Const Code39Chars As String = "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ-. $/+%*"
     Private Const Code39Bits As String = "03412106116003113007002512406410904914801911805800D10C04C01C1030431420131120520071060460161810C11C00911900D00851840C40A80A208A02A094"
 
@@ -62,7 +63,10 @@ Public Class FormBarcodeSelect
                                               Next
                                               x += unit
                                           Next
-                                          e.Graphics.DrawString(code, Control.DefaultFont, Brushes.Black, e.MarginBounds.Left + (i Mod cols) * w + w * 0.05, y + h * 0.6)
+                                          ' The number goes under the bars as outlines: Mono prints DrawString text at another scale.
+                                          Dim text As New Drawing2D.GraphicsPath
+                                          text.AddString(code, FontFamily.GenericSansSerif, 0, Math.Min(h * 0.2!, w * 1.4! / code.Length), New PointF(e.MarginBounds.Left + (i Mod cols) * w + w * 0.05, y + h * 0.6), StringFormat.GenericDefault)
+                                          e.Graphics.FillPath(Brushes.Black, text)
                                           k += 1
                                       Next
                                       e.HasMorePages = k < barcodes.Count

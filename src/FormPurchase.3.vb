@@ -12,12 +12,12 @@ Partial Public Class FormPurchase
     ''' Closing the form always attempts a save before hiding the main-menu entry that Load made
     ''' visible.
     ''' </summary>
-    Private Sub FormPurchase_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub FormPurchase_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         SaveTwo()
         FormMainMenu.FormPurchaseToolStripMenuItem.Visible = False
     End Sub
 
-    Private Sub FormPurchase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormPurchase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         FormMainMenu.FormPurchaseToolStripMenuItem.Visible = True
 

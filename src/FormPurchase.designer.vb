@@ -1207,7 +1207,7 @@ Partial Class FormPurchase
         '
         'DateTimePickerRequiredDate
         '
-        Me.DateTimePickerRequiredDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PurchaseBindingSource, "RequiredDate", True))
+        Me.DateTimePickerRequiredDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PurchaseBindingSource, "RequiredDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Now))
         resources.ApplyResources(Me.DateTimePickerRequiredDate, "DateTimePickerRequiredDate")
         Me.DateTimePickerRequiredDate.Name = "DateTimePickerRequiredDate"
         '
