@@ -222,8 +222,8 @@ Partial Class FormOrders2
         '
         'OrdersOrderDetailsBindingSource
         '
-        Me.OrdersOrderDetailsBindingSource.DataMember = "OrdersOrder Details"
         Me.OrdersOrderDetailsBindingSource.DataSource = Me.OrdersBindingSource
+        Me.OrdersOrderDetailsBindingSource.DataMember = "OrdersOrder Details"
         '
         'OrdersBindingNavigator
         '

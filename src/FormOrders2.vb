@@ -7,6 +7,12 @@ Public Class FormOrders2
     ''' </summary>
     Public paid As Boolean = False
     ''' <summary>
+    ''' A row added through AddNew becomes the current one (Mono's BindingSource leaves the position).
+    ''' </summary>
+    Private Sub OrdersBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles OrdersBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso OrdersBindingSource(e.NewIndex).IsNew Then OrdersBindingSource.Position = e.NewIndex
+    End Sub
+    ''' <summary>
     ''' Writes changes in a fixed order: deleted, then added, then modified orders, then the same
     ''' three steps for details. New order rows are inserted before the detail rows that point at
     ''' them. GetChanges returns Nothing when no row is in that state.
@@ -16,12 +22,25 @@ Public Class FormOrders2
             Me.Validate()
             ' Validate and EndEdit commit pending control edits to the rows before changes are
             ' collected. A failing detail edit is cancelled rather than stopping the save.
+            ' Mono's EndEdit does not read the bound controls, so they write their values first.
+            For Each c As Control In Controls
+                For Each b As Binding In c.DataBindings
+                    Try
+                        b.WriteValue()
+                    Catch ex As Exception
+                    End Try
+                Next
+            Next
             Me.OrdersBindingSource.EndEdit()
             Try
                 Me.OrdersOrderDetailsBindingSource.EndEdit()
             Catch ex As Exception
                 Order_DetailsDataGridView.CancelEdit()
             End Try
+            ' The empty entry line (see Orders_Ptotal) is not saved.
+            For i As Integer = OrdersOrderDetailsBindingSource.Count - 1 To 0 Step -1
+                If IsDBNull(OrdersOrderDetailsBindingSource(i)("UnitPrice")) Then OrdersOrderDetailsBindingSource.RemoveAt(i)
+            Next
             Dim ordersDataTable As NorthwindDataSet.OrdersDataTable = Me.NorthwindDataSet.Orders.GetChanges(System.Data.DataRowState.Deleted)
             Dim orders2DataTable As NorthwindDataSet.OrdersDataTable = Me.NorthwindDataSet.Orders.GetChanges(System.Data.DataRowState.Added)
             Dim orders1DataTable As NorthwindDataSet.OrdersDataTable = Me.NorthwindDataSet.Orders.GetChanges(System.Data.DataRowState.Modified)
@@ -104,6 +123,8 @@ Public Class FormOrders2
     ''' </summary>
     Private Sub FormOrders2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         OrdersBindingNavigatorSaveItem.PerformClick()
+        ' Mono fails the validation of the empty invoice number box, which would keep the form open.
+        e.Cancel = False
 
     End Sub
 
@@ -128,11 +149,18 @@ Public Class FormOrders2
     ''' written into the bound labels.
     ''' </summary>
     Private Sub FormOrders2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono: entering the grid's own new row adds two lines and Enter there fails, so
+        ' Orders_Ptotal keeps one empty line instead; and the grid binds its columns only when
+        ' bound again once the order exists.
+        Order_DetailsDataGridView.AllowUserToAddRows = False
         Order_DetailsTableAdapter.Fill(Me.NorthwindDataSet.Order_Details)
         OrdersTableAdapter.FillByTop10(Me.NorthwindDataSet.Orders)
         BindingNavigatorAddNewItem.PerformClick()
+        Order_DetailsDataGridView.DataSource = Nothing
+        Order_DetailsDataGridView.DataSource = OrdersOrderDetailsBindingSource
         OrderDateLabel1.Text = Now.Date
         CustomerIDLabel1.Text = "1"
+        Orders_Ptotal()
     End Sub
 
     ''' <summary>
@@ -170,6 +198,7 @@ Public Class FormOrders2
                             .Cells("ProductID_Orders").Value = "0"
                             .Cells("UserCode_Orders").Value = .Cells("UnitPrice_Orders").Value
                         End With
+                        Orders_Ptotal()
                         ' SendKeys are queued and run after this handler returns, once the grid
                         ' has moved on. Up then Right returns the cursor to the quantity cell of
                         ' the same row.
@@ -229,6 +258,13 @@ Public Class FormOrders2
             If StatusComboBox.Text = "" Then
                 StatusComboBox.Text = "服务中"
             End If
+            With Order_DetailsDataGridView
+                If .RowCount = 0 OrElse "" & .Rows(.RowCount - 1).Cells("UnitPrice_Orders").Value <> "" Then
+                    Dim line As DataRow = NorthwindDataSet.Order_Details.NewRow()
+                    line("OrderID") = OrdersBindingSource.Current("OrderID")
+                    NorthwindDataSet.Order_Details.Rows.Add(line)
+                End If
+            End With
         Catch ex As Exception
 
         End Try
@@ -399,8 +435,8 @@ Public Class FormOrders2
                 PnrText = PnrText & ColTitleS & "Suma" & CRLF
 
                 PnrText = PnrText & LINEAS & CRLF
-                ' Stops one row early to leave out the grid's empty new-row placeholder.
-                For fila As Integer = 0 To Order_DetailsDataGridView.RowCount - 2
+                ' The empty entry line is removed by the save before printing.
+                For fila As Integer = 0 To Order_DetailsDataGridView.RowCount - 1
                     Try
                         Dim strCant As String, strDesc As String, strP_unitar As String, strP_otal As String, P_unitar_txt As String
                         Dim dbP_unitar As Double
