@@ -59,8 +59,9 @@ Public Class ConfigTests
         MessageBoxes.AnswerWith(DialogResult.OK)
         f.TabControl1.SelectedTab = f.TabPageDBAdmin
         Dim before = File.ReadAllBytes(db)
+        Dim listed = f.ComboBoxDBbakList.Items.Cast(Of String).ToList()
         f.ButtonBack.PerformClick()
-        Dim made = f.ComboBoxDBbakList.Items.Cast(Of String).OrderByDescending(Function(n) File.GetLastWriteTime(Path.Combine(Application.StartupPath, "Bakup", n))).First()
+        Dim made = f.ComboBoxDBbakList.Items.Cast(Of String).Except(listed).Single()
         Dim adapter As New NorthwindDataSetTableAdapters.ProductsTableAdapter
         adapter.DeleteAllQuery()
         Assert.NotEqual(before, File.ReadAllBytes(db))
