@@ -678,6 +678,7 @@ Partial Public Class FormOrders
         row.EndEdit()
         If Not (CheckBoxPrnA4.Checked And CheckBoxA4Ped.Checked) Then DocNo(AutoFactura())
         DropEmptyLines()
+        SaleStatistics()
         SaveTwoB()
         If UsedVoucher Then
             Me.NorthwindDataSet.Vouchers.FindByVouchersID(CInt(VoucherID)).Final = "1"
@@ -698,6 +699,30 @@ Partial Public Class FormOrders
             OrderDateTextBox.Text = Today()
             TextBoxEmploye.Text = EmployeName
             NewLine()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Each line's quantity leaves its product's stock (an invoice keeps it when FacturaNoStock is set) and adds to
+    ''' its sales; the total adds to the customer's consumption.
+    ''' </summary>
+    Private Sub SaleStatistics()
+        For Each line As DataGridViewRow In Order_DetailsDataGridView.Rows
+            If line.IsNewRow OrElse "" & line.Cells("ProductID_Orders").Value.ToString = "" Then Continue For
+            Me.ProductsTableAdapter.FillByPID(Me.NorthwindDataSet.Products, line.Cells("ProductID_Orders").Value, line.Cells("ProductID_Orders").Value)
+            If Me.NorthwindDataSet.Products.Count = 0 Then Continue For
+            Dim product As NorthwindDataSet.ProductsRow = Me.NorthwindDataSet.Products(0)
+            Dim quantity As Double = Num("" & line.Cells("Quantity_Orders").Value.ToString)
+            If Not (My.Settings.FacturaNoStock And Val(FacturaIDTextBox.Text) > 0) Then product.UnitsInStock = Val("" & product("UnitsInStock").ToString) - quantity
+            product.UnitsOnOrder = Val("" & product("UnitsOnOrder").ToString) + quantity
+            product.EndEdit()
+            Me.ProductsTableAdapter.Update(Me.NorthwindDataSet.Products)
+        Next
+        Dim customer As NorthwindDataSet.CustomersRow = Me.NorthwindDataSet.Customers.FindByCustomerID(CustomerIDTextBox.Text)
+        If customer IsNot Nothing Then
+            customer.ConsumerOnOrder = Val("" & customer("ConsumerOnOrder").ToString) + Num(TextBoxTTOTAL.Text)
+            customer.EndEdit()
+            Me.CustomersTableAdapter.Update(Me.NorthwindDataSet.Customers)
         End If
     End Sub
 

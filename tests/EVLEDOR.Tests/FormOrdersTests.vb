@@ -117,6 +117,12 @@ Public Class FormOrdersTests
         Assert.Equal(2.0, CDbl(lines(0)("Quantity")))
         Assert.Equal("B2", lines(1)("UserCode"))
         Assert.Equal(1.0, CDbl(lines(1)("Quantity")))
+        Dim ds As New NorthwindDataSet
+        Call New ProductsTableAdapter().FillByPID(ds.Products, "A1", "A1")
+        Assert.Equal(-2, CInt(ds.Products(0)("UnitsInStock")))
+        Assert.Equal(2, CInt(ds.Products(0)("UnitsOnOrder")))
+        Call New CustomersTableAdapter().FillBy(ds.Customers, "1")
+        Assert.Equal(25D, CDec(ds.Customers(0)("ConsumerOnOrder")))
     End Sub
 
     <Fact>
