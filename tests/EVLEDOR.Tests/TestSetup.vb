@@ -8,6 +8,7 @@ Public Module TestSetup
     ''' and the program pointed at it.</summary>
     Public Function FreshDatabase() As String
         EVLEDOR.My.MySettings.Default.Reset()
+        MessageBoxes.Watch?.Stop() ' the watcher answers only the boxes of the test that asked it
         Dim dir As String = Path.Combine(Path.GetTempPath(), "evledor-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Dim db As String = Path.Combine(dir, "data.mdb")
@@ -21,7 +22,7 @@ End Module
 Public Class MessageBoxes
     Public Shared ReadOnly Texts As New List(Of String)
     Private Shared Answer As DialogResult
-    Private Shared WithEvents Watch As Timer
+    Friend Shared WithEvents Watch As Timer
 
     Public Shared Sub AnswerWith(ByVal result As DialogResult)
         Texts.Clear()
