@@ -83,6 +83,16 @@ Partial Public Class FormReportNew
     Private Sub OrdersDataGridView_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles OrdersDataGridView.CellMouseDoubleClick
         GroupBoxTicket.Visible = Not GroupBoxTicket.Visible
     End Sub
+    ''' <summary>
+    ''' The lines popup shows the lines of the order current in the list. Its sources hold the whole lines tables
+    ''' (under Mono a source bound through the relation does not follow the list), filtered here.
+    ''' </summary>
+    Private Sub OrdersDataGridView_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OrdersDataGridView.CurrentCellChanged
+        Dim id As Integer = 0
+        If OrdersDataGridView.CurrentRow IsNot Nothing Then id = Val(OrdersDataGridView.CurrentRow.Cells("listOrderID").Value.ToString)
+        OrderSubtotalsDayNewOrdersticketBindingSource.Filter = "OrderID = " & id
+        PurchaseSubtotalsDayNew_Purchase_ticketBindingSource.Filter = "OrderID = " & id
+    End Sub
     Private Sub TextBoxFind_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxFind.TextChanged
 
     End Sub

@@ -374,8 +374,8 @@ Partial Class FormReportNew
         '
         'OrderSubtotalsDayNewOrdersticketBindingSource
         '
-        Me.OrderSubtotalsDayNewOrdersticketBindingSource.DataMember = "Order Subtotals Day New_Orders_ticket"
-        Me.OrderSubtotalsDayNewOrdersticketBindingSource.DataSource = Me.OrderSubtotalsDayNewBindingSource
+        Me.OrderSubtotalsDayNewOrdersticketBindingSource.DataMember = "Orders_ticket"
+        Me.OrderSubtotalsDayNewOrdersticketBindingSource.DataSource = Me.NorthwindDataSet
         '
         'OrderSubtotalsDayNewBindingSource
         '
@@ -964,8 +964,8 @@ Partial Class FormReportNew
         '
         'PurchaseSubtotalsDayNew_Purchase_ticketBindingSource
         '
-        Me.PurchaseSubtotalsDayNew_Purchase_ticketBindingSource.DataMember = "Purchase Subtotals Day New_Purchase_ticket"
-        Me.PurchaseSubtotalsDayNew_Purchase_ticketBindingSource.DataSource = Me.Purchase_Subtotals_Day_NewBindingSource
+        Me.PurchaseSubtotalsDayNew_Purchase_ticketBindingSource.DataMember = "Purchase _ticket"
+        Me.PurchaseSubtotalsDayNew_Purchase_ticketBindingSource.DataSource = Me.NorthwindDataSet
         '
         'Purchase_Subtotals_Day_NewBindingSource
         '

@@ -1162,8 +1162,8 @@ Namespace NorthwindDataSetTableAdapters
             Me._commandCollection(1) = New SqliteCommand
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT COUNT(SubTotal) AS [Order Record], date(OrderDate) AS OrderDate, SUM(SubTotal) AS Subtotal FROM [Order "& _ 
-                    "Subtotals Day New] WHERE (date(OrderDate) BETWEEN date(@StartDate) AND date(@EndDate)) GROUP BY "& _ 
-                    "date(OrderDate) ORDER BY date(OrderDate)"
+                    "Subtotals Day New] WHERE (date(OrderDate) BETWEEN date(@StartDate) AND date(@EndDate)) AND "& _ 
+                    "(Final = '1' AND IFNULL(Del, '') <> '1' AND IFNULL(Status, '') <> '被注销') GROUP BY date(OrderDate) ORDER BY date(OrderDate)"
             Me._commandCollection(1).CommandType = CommandType.Text
             Me._commandCollection(1).Parameters.Add(New SqliteParameter("@StartDate", DbType.DateTime))
             Me._commandCollection(1).Parameters.Add(New SqliteParameter("@EndDate", DbType.DateTime))
@@ -1274,7 +1274,7 @@ Namespace NorthwindDataSetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT date(OrderDate) AS OrderDate, PayMode, Status, COUNT(SubTotal) AS [Order Record], SUM(SubTotal) AS "& _ 
                     "Subtotal FROM [Order Subtotals Day New] WHERE (date(OrderDate) BETWEEN date(@StartDate) AND date(@EndDate)) "& _ 
-                    "GROUP BY date(OrderDate), PayMode, Status ORDER BY date(OrderDate)"
+                    "AND (Final = '1' AND IFNULL(Del, '') <> '1' AND IFNULL(Status, '') <> '被注销') GROUP BY date(OrderDate), PayMode, Status ORDER BY date(OrderDate)"
             Me._commandCollection(0).CommandType = CommandType.Text
             Me._commandCollection(0).Parameters.Add(New SqliteParameter("@StartDate", DbType.DateTime))
             Me._commandCollection(0).Parameters.Add(New SqliteParameter("@EndDate", DbType.DateTime))
@@ -1383,7 +1383,7 @@ Namespace NorthwindDataSetTableAdapters
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT COUNT(SubTotal) AS [Order Record], date(OrderDate) AS OrderDate, SUM(SubTotal) AS Subtotal FROM [Order "& _ 
                     "Subtotals Day New] WHERE (FacturaID > 0) AND (date(OrderDate) BETWEEN date(@StartDate) AND date(@EndDate)) "& _ 
-                    "GROUP BY date(OrderDate) ORDER BY date(OrderDate)"
+                    "AND (Final = '1' AND IFNULL(Del, '') <> '1' AND IFNULL(Status, '') <> '被注销') GROUP BY date(OrderDate) ORDER BY date(OrderDate)"
             Me._commandCollection(1).CommandType = CommandType.Text
             Me._commandCollection(1).Parameters.Add(New SqliteParameter("@StartDate", DbType.DateTime))
             Me._commandCollection(1).Parameters.Add(New SqliteParameter("@EndDate", DbType.DateTime))
@@ -1496,7 +1496,8 @@ Namespace NorthwindDataSetTableAdapters
                     "0))) AS Subtotal, MAX(d.UserCode) AS UserCode, MAX(d.ProductName) AS ProductName, c.CategoryName FROM "& _ 
                     "(([Order Details] d INNER JOIN Orders o ON o.OrderID = d.OrderID) LEFT JOIN Products p ON p.ProductID = "& _ 
                     "d.ProductID) LEFT JOIN Categories c ON c.CategoryID = p.CategoryID WHERE (date(o.OrderDate) BETWEEN "& _ 
-                    "date(@StartDate) AND date(@EndDate)) GROUP BY p.CategoryID, o.Status ORDER BY Subtotal DESC"
+                    "date(@StartDate) AND date(@EndDate)) AND (o.Final = '1' AND IFNULL(o.Del, '') <> '1' AND IFNULL(o.Status, '') "& _ 
+                    "<> '被注销') GROUP BY p.CategoryID, o.Status ORDER BY Subtotal DESC"
             Me._commandCollection(0).CommandType = CommandType.Text
             Me._commandCollection(0).Parameters.Add(New SqliteParameter("@StartDate", DbType.DateTime))
             Me._commandCollection(0).Parameters.Add(New SqliteParameter("@EndDate", DbType.DateTime))

@@ -7,8 +7,9 @@ Public Class ReportTests
 
     ''' <summary>Three closed sales saved through the program's adapters: on Day1 order 2, invoiced (factura 1) and
     ''' paid in cash (2 x 10), and order 3 paid by VISA (1 x 15.5); on Day2 order 4 in cash (3 x 5). The last two
-    ''' have no invoice number, as the simple sales window leaves it.</summary>
-    Private Sub ThreeOrders()
+    ''' have no invoice number, as the simple sales window leaves it. With voidedAndUnpaid also on Day1 order 5, voided
+    ''' after it was invoiced (factura 2, 3 x 1), and order 6, still unpaid (1 x 7), as FormOrders leaves them.</summary>
+    Private Sub ThreeOrders(Optional ByVal voidedAndUnpaid As Boolean = False)
         FreshDatabase()
         Authority_ReportHide = True
         Authority_ReportDay = True
@@ -16,6 +17,14 @@ Public Class ReportTests
         Sale(data, 2, Day1, 1, "Cash", "Agua", 10, 2)
         Sale(data, 3, Day1, 0, "VISA", "Pan", 15.5D, 1)
         Sale(data, 4, Day2, 0, "Cash", "Vino", 5, 3)
+        If voidedAndUnpaid Then
+            Sale(data, 5, Day1, 2, "Cash", "Sal", 1, 3)
+            Sale(data, 6, Day1, 0, "Cash", "Te", 7, 1)
+            data.Orders.FindByOrderID(5).Del = "1"
+            data.Orders.FindByOrderID(5).Status = "被注销"
+            data.Orders.FindByOrderID(6).Final = "0"
+            data.Orders.FindByOrderID(6).Status = "服务中"
+        End If
         Dim orders As New NorthwindDataSetTableAdapters.OrdersTableAdapter
         orders.Update(data.Orders)
         Dim details As New NorthwindDataSetTableAdapters.Order_DetailsTableAdapter
@@ -84,7 +93,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub MonthReportGivesThePerDayTotalsInTheRange()
-        ThreeOrders()
+        ThreeOrders(True)
         Dim f As New FormReportMounthF
         f.Show()
         f.DateTimePickerMonthF.Value = Day1
@@ -96,6 +105,42 @@ Public Class ReportTests
         Assert.Equal(35.5, days(0).Subtotal)
         Assert.Equal(15.0, days(1).Subtotal)
         Assert.Equal(FormatNumber(50.5, 2), f.LabelTotal.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MonthTabAndCategoryRankingCountOnlyPaidSales()
+        ThreeOrders(True)
+        Dim f As New FormReportNew
+        f.Show()
+        f.OrderDFDateTool.Value = Day1
+        f.DateTimePickerMonthF.Value = Day1
+        f.DateTimePickerMonthF_end.Value = Day2
+        f.TabControl1.SelectedTab = f.TabPageMonth
+        f.ButtonOrderMonthF.PerformClick()
+        Assert.Equal(FormatNumber(20, 2), f.LabelOrderDateFTotal.Text)
+        f.MonthDetailsRadioButton.Checked = True
+        f.ButtonOrderMonthF.PerformClick()
+        Assert.Equal(FormatNumber(50.5, 2), f.LabelOrderDateFTotal.Text)
+        f.ButtonCate.PerformClick()
+        Assert.Equal(1, f.NorthwindDataSet.Order_Top_Products.Count)
+        Assert.Equal(35.5, CDbl(f.NorthwindDataSet.Order_Top_Products(0).Subtotal))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OrderLinesShowTheLinesOfTheChosenOrder()
+        ThreeOrders()
+        Dim f As New FormReportNew
+        f.Show()
+        f.OrderDFDateTool.Value = Day1
+        f.ButtonDayF.PerformClick()
+        f.OrdersDataGridView.CurrentCell = f.OrdersDataGridView.Rows(1).Cells("listOrderID")
+        f.Button1.PerformClick()
+        Dim lines = f.Orders_ticketDataGridView.Rows
+        Assert.Equal(1, lines.Count)
+        Assert.Equal("Pan", lines(0).Cells("DataGridViewTextBoxColumn4").Value)
+        Assert.Equal(15.5, CDbl(lines(0).Cells("Subtotal").Value))
         f.Close()
     End Sub
 
