@@ -7,22 +7,32 @@ Public Class FormCustomer
 
     Private Sub FormCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CustomersTableAdapter.Fill(Me.NorthwindDataSet.Customers)
-        ' New rows belong to the side this list shows and start as the seeded ones do: no
-        ' discount (factor 1) and nothing bought or sold; the sale and purchase screens can't
-        ' load a customer whose totals or discount are empty.
-        Me.NorthwindDataSet.Customers.OrderColumn.DefaultValue = Customers_sale
+        ' New rows start as the seeded ones do: no discount (factor 1) and nothing bought or
+        ' sold; the sale and purchase screens can't load a customer whose totals or discount are empty.
         Me.NorthwindDataSet.Customers.DiscountColumn.DefaultValue = 1
         Me.NorthwindDataSet.Customers.ConsumerOnOrderColumn.DefaultValue = 0
         Me.NorthwindDataSet.Customers.ConsumerOnPurchaseColumn.DefaultValue = 0
+        ' A line without its code stays in the list (Mono's grid throws on leaving it, raising no DataError); saving refuses it.
+        Me.NorthwindDataSet.Customers.CustomerIDColumn.AllowDBNull = True
+        ButtonSave.Enabled = Authority_EditCustomer
+        ButtonAdd.Enabled = Authority_EditCustomer
+        CustomersDataGridView.ReadOnly = Not Authority_EditCustomer
+    End Sub
+
+    ''' <summary>
+    ''' The one window serves both sides: each opening shows the side Customers_sale asks for, with its
+    ''' title; new rows belong to it.
+    ''' </summary>
+    Public Shadows Sub Show()
+        Me.NorthwindDataSet.Customers.OrderColumn.DefaultValue = Customers_sale
         If Customers_sale Then
             CustomersBindingSource.Filter = "[Order] = True OR [Order] IS NULL"
+            Me.Text = "客户列表"
         Else
             CustomersBindingSource.Filter = "[Order] = False"
             Me.Text = "供应商"
         End If
-        ButtonSave.Enabled = Authority_EditCustomer
-        ButtonAdd.Enabled = Authority_EditCustomer
-        CustomersDataGridView.ReadOnly = Not Authority_EditCustomer
+        MyBase.Show()
     End Sub
 
     ' A new line to type in; the grid has no new-row line of its own (Mono's adds blank rows).
@@ -36,6 +46,10 @@ Public Class FormCustomer
         Try
             Me.Validate()
             Me.CustomersBindingSource.EndEdit()
+            If Me.NorthwindDataSet.Customers.Select("CustomerID IS NULL OR CustomerID = ''").Length > 0 Then
+                MsgBox("编号不能为空。")
+                Exit Sub
+            End If
             Me.CustomersTableAdapter.Update(Me.NorthwindDataSet.Customers)
         Catch ex As Exception
             MsgBox(ex.Message)

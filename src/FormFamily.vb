@@ -4,6 +4,9 @@ Public Class FormFamily
     Private Sub FormFamily_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CategoriesTableAdapter.Fill(Me.NorthwindDataSet.Categories)
         Me.CustomersTableAdapter.Fill(Me.NorthwindDataSet.Customers)
+        ' Mono shows each box's first item without selecting it (SelectedValue Nothing): the item shown is the one chosen.
+        If ComboBoxCatalogo.Items.Count > 0 Then ComboBoxCatalogo.SelectedIndex = 0
+        If ComboBoxCustomer.Items.Count > 0 Then ComboBoxCustomer.SelectedIndex = 0
 
     End Sub
 

@@ -182,7 +182,7 @@ Public Class FormLogin
     ' Boolean into a CheckState as .NET's does, and stops filling the remaining boxes.
     Private Sub Rights_Format(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If e.DesiredType Is GetType(CheckState) Then
-            If e.Value Is DBNull.Value Then e.Value = CheckState.Indeterminate Else e.Value = IIf(e.Value, CheckState.Checked, CheckState.Unchecked)
+            If e.Value Is DBNull.Value Then e.Value = CheckState.Unchecked Else e.Value = IIf(e.Value, CheckState.Checked, CheckState.Unchecked)
         End If
     End Sub
 

@@ -51,9 +51,13 @@ CREATE TABLE Vouchers (
     VouchersID INTEGER PRIMARY KEY AUTOINCREMENT, OrderID INTEGER, CustomerID TEXT, OrderDate DATETIME,
     OrderTime DATETIME, Final TEXT, Status TEXT, Del TEXT, RequiredDate DATETIME, Cash CURRENCY
 );
+-- The rights are Jet's Yes/No columns, which never hold Null: a right not given is stored as 0 (not granted).
 CREATE TABLE [Config] (
-    UserID TEXT, OrderList BIT, UserPW TEXT, [Config] BIT, ReportDay BIT, ReportMonth BIT, ReportHide BIT,
-    [Language] TEXT, DelDB BIT, EditCustomer BIT, EditProduct BIT, ID INTEGER PRIMARY KEY AUTOINCREMENT
+    UserID TEXT, OrderList BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0, UserPW TEXT,
+    [Config] BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0, ReportDay BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    ReportMonth BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0, ReportHide BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    [Language] TEXT, DelDB BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0, EditCustomer BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    EditProduct BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0, ID INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE [String] (
     LanguageName TEXT, LanguageString TEXT

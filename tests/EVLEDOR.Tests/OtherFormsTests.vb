@@ -133,8 +133,10 @@ Public Class OtherFormsTests
         login.OK.PerformClick()
         Assert.True(LoginOK)
         Assert.Equal("clerk", EmployeName)
-        Assert.True(Authority_ReportDay)
-        Assert.False(Authority_Config)
+        ' Only the right ticked: those left unticked are stored and read as not granted.
+        Assert.Equal({True, False, False, False, False, False, False, False}, {Authority_ReportDay, Authority_Config,
+            Authority_ReportMonth, Authority_ReportHide, Authority_OrderList, Authority_DelDB, Authority_EditProduct, Authority_EditCustomer})
+        Assert.False(CBool(New ConfigTableAdapter().GetData().Select("UserID = 'clerk'")(0)("DelDB")))
         EVLEDOR.My.MyProject.Forms.FormMainMenu.Close()
         login.Close()
     End Sub

@@ -121,27 +121,32 @@ Public Class ProductsCustomersTests
         f.Close()
     End Sub
 
-    <Fact>
-    Public Sub FormFamilyCategoryFilterListsOnlyThatCategoryInFormProduct()
-        FreshDatabase()
-        Dim ds As New NorthwindDataSet
-        ds.Categories.Rows.Add(Nothing, "Fruit")
-        ds.Categories.Rows.Add(Nothing, "Bread")
-        Call New CategoriesTableAdapter().Update(ds.Categories)
-        Dim fruit As Integer = CInt(New CategoriesTableAdapter().GetData().Select("CategoryName = 'Fruit'")(0)("CategoryID"))
-        Dim bread As Integer = CInt(New CategoriesTableAdapter().GetData().Select("CategoryName = 'Bread'")(0)("CategoryID"))
-        AddProducts({"F1", "Apple", fruit, 4, 2}, {"F2", "Pear", fruit, 4, 2}, {"B1", "Baguette", bread, 4, 2})
-        Dim family As New FormFamily
-        family.Show()
-        Application.DoEvents()
-        family.ComboBoxCatalogo.SelectedValue = fruit
+    ''' <summary>FormFamily's 按类别查找 and what FormProduct then lists.</summary>
+    Private Function ListedByCategory(ByVal family As FormFamily) As List(Of String)
         family.ButtonCatalogo.PerformClick()
         Do While Forms.FormProduct.TimerCatalogo.Enabled
             Application.DoEvents()
         Loop
+        Assert.True(Forms.FormProduct.Visible)
+        Return Codes(Forms.FormProduct.ProductsBindingSource).OrderBy(Function(c) c).ToList()
+    End Function
+
+    <Fact>
+    Public Sub FormFamilyCategoryShownOrChosenListsOnlyThatCategoryInFormProduct()
+        FreshDatabase()
+        Dim ds As New NorthwindDataSet
+        ds.Categories.Rows.Add(5, "Fruit")
+        ds.Categories.Rows.Add(6, "Bread")
+        Call New CategoriesTableAdapter().Update(ds.Categories)
+        AddProducts({"F1", "Apple", 5, 4, 2}, {"F2", "Pear", 5, 4, 2}, {"B1", "Baguette", 6, 4, 2})
+        Dim family As New FormFamily
+        family.Show()
+        Application.DoEvents()
         Try
-            Assert.True(Forms.FormProduct.Visible)
-            Assert.Equal({"F1", "F2"}, Codes(Forms.FormProduct.ProductsBindingSource).OrderBy(Function(c) c))
+            Assert.Equal("Fruit", family.ComboBoxCatalogo.Text) ' shown first, not chosen
+            Assert.Equal({"F1", "F2"}, ListedByCategory(family))
+            family.ComboBoxCatalogo.SelectedValue = 6
+            Assert.Equal({"B1"}, ListedByCategory(family))
         Finally
             Forms.FormProduct.Close()
             family.Close()
@@ -241,5 +246,45 @@ Public Class ProductsCustomersTests
         Assert.True(f.CustomersDataGridView.ReadOnly)
         Assert.False(f.ButtonAdd.Enabled)
         f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ACustomerLineWithoutACodeIsRefusedAndTheListGoesOn()
+        FreshDatabase()
+        Authority_EditCustomer = True
+        Customers_sale = True
+        MessageBoxes.AnswerWith(DialogResult.OK)
+        Dim f As New FormCustomer
+        f.Show()
+        Application.DoEvents()
+        f.ButtonAdd.PerformClick()
+        Dim g As DataGridView = f.CustomersDataGridView
+        Dim row As Integer = f.CustomersBindingSource.Position
+        TypeCell(g, "CompanyName", row, "Ana")
+        f.ButtonSave.PerformClick()
+        Assert.Equal({"编号不能为空。"}, MessageBoxes.Texts)
+        TypeCell(g, "CompanyName", 0, "Walk-in") ' another line
+        TypeCell(g, "CustomerID", row, "C9")
+        f.ButtonSave.PerformClick()
+        f.Close()
+        Dim c = New CustomersTableAdapter().GetData()
+        Assert.Equal("Ana", c.FindByCustomerID("C9")("CompanyName"))
+        Assert.Equal("Walk-in", c.FindByCustomerID("1")("CompanyName"))
+    End Sub
+
+    <Fact>
+    Public Sub OpeningTheSupplierListThenTheCustomerListShowsCustomersOnly()
+        FreshDatabase()
+        Authority_EditCustomer = True
+        Dim main As New FormMainMenu
+        main.Show()
+        main.供应商ToolStripMenuItem.PerformClick()
+        Dim list As FormCustomer = Forms.FormCustomer
+        Assert.Equal({"2"}, CustomerIDs(list.CustomersBindingSource))
+        main.ToolStripButtonClient.PerformClick()
+        Assert.Equal({"1"}, CustomerIDs(list.CustomersBindingSource))
+        Assert.Equal("客户列表", list.Text)
+        list.Close()
+        main.Close()
     End Sub
 End Class
