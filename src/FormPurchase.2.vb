@@ -2,22 +2,25 @@ Partial Public Class FormPurchase
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Totals the lines: Total_Orders = Quantity × UnitPrice × (1 - Discount), then the quantity and
-    ''' amount labels. A new purchase with no status gets the first one.
+    ''' Totals the lines (LineTotal), shown in Total_Orders, then the quantity and amount labels. A new
+    ''' purchase with no status gets the first one.
     ''' </summary>
     Private Sub Orders_Ptotal()
         Try
             total_price = 0
             total_Quantity = 0
-            For Each row As DataGridViewRow In Order_DetailsDataGridView.Rows
+            For Each line As DataRowView In Lines()
                 Try
-                    If Not row.IsNewRow Then
-                        row.Cells("Total_Orders").Value = row.Cells("Quantity").Value * row.Cells("UnitPricePP").Value * (1 - row.Cells("Discount_Orders").Value)
-                        total_Quantity += row.Cells("Quantity").Value
-                        total_price += row.Cells("Total_Orders").Value
-                    End If
+                    total_Quantity += line("Quantity")
+                    total_price += LineTotal(line)
                 Catch ex As Exception
 
+                End Try
+            Next
+            For Each row As DataGridViewRow In Order_DetailsDataGridView.Rows
+                Try
+                    If row.DataBoundItem IsNot Nothing Then row.Cells("Total_Orders").Value = FormatNumber000(LineTotal(row.DataBoundItem))
+                Catch ex As Exception
                 End Try
             Next
             QuantityTotalLabel1.Text = total_Quantity
@@ -27,6 +30,20 @@ Partial Public Class FormPurchase
 
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The purchase's lines that hold a product (not the empty entry line).
+    ''' </summary>
+    Private Function Lines() As List(Of DataRowView)
+        Return PurchaseDetailsBindingSource.Cast(Of DataRowView)().Where(Function(l) Not IsDBNull(l("ProductID"))).ToList()
+    End Function
+
+    ''' <summary>
+    ''' A line's amount to the cent: Quantity × UnitPrice × (1 - Discount).
+    ''' </summary>
+    Private Function LineTotal(ByVal line As DataRowView) As Double
+        Return Math.Round(line("Quantity") * line("UnitPrice") * (1 - CDec(line("Discount"))), 2)
+    End Function
 
     ''' <summary>
     ''' Writes only the purchase headers (deletes, inserts, edits), as the multi-user Load needs
@@ -50,8 +67,12 @@ Partial Public Class FormPurchase
     ''' <summary>
     ''' The lines are the Purchase Details rows of the purchase shown, kept by OrderIDTextBox_TextChanged
     ''' (Mono's BindingSource does not follow the Purchase_Purchase Details relation of the designer).
+    ''' The grid is bound once they are loaded (Timer1; Mono's grid misses rows filled after binding) and
+    ''' has no new-row line (Mono's goes wrong after the first line): the form keeps an empty line (NewLine).
     ''' </summary>
     Private Sub FormPurchase_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.HandleCreated
+        Order_DetailsDataGridView.DataSource = Nothing
+        Order_DetailsDataGridView.AllowUserToAddRows = False
         PurchaseDetailsBindingSource.DataMember = ""
         PurchaseDetailsBindingSource.DataSource = Me.NorthwindDataSet
         PurchaseDetailsBindingSource.DataMember = "Purchase Details"
@@ -89,10 +110,26 @@ Partial Public Class FormPurchase
         Next
     End Sub
 
+    ''' <summary>
+    ''' Keeps one empty line at the end, where the cursor goes for the next code; the grid is redrawn
+    ''' from the lines, as Mono's grid falls out of step with lines added in code.
+    ''' </summary>
+    Private Sub NewLine()
+        If PurchaseDetailsBindingSource.Count = 0 OrElse Not IsDBNull(PurchaseDetailsBindingSource(PurchaseDetailsBindingSource.Count - 1)("ProductID")) Then
+            PurchaseDetailsBindingSource.AddNew()
+            PurchaseDetailsBindingSource.EndEdit()
+        End If
+        PurchaseDetailsBindingSource.ResetBindings(False)
+        Orders_Ptotal()
+        Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(0, Order_DetailsDataGridView.RowCount - 1)
+    End Sub
+
     Private Sub FormPurchase_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Mono cancels the close beforehand once the grid has had the focus.
+        ' Mono cancels the close beforehand once the grid has had the focus. The grid's new-row line
+        ' comes back, which SaveTwo reads as "no lines" when the purchase is empty.
         e.Cancel = False
         DropEmptyLines()
+        Order_DetailsDataGridView.AllowUserToAddRows = True
         WriteHeader()
     End Sub
 
@@ -117,11 +154,15 @@ Partial Public Class FormPurchase
         DropEmptyLines()
         WriteHeader()
         SaveTwo()
+        NewLine()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.Enabled = False
+        If Not Loadok Then Exit Sub
+        Order_DetailsDataGridView.DataSource = PurchaseDetailsBindingSource
         Order_DetailsDataGridView.Focus()
+        NewLine()
     End Sub
 
     Private Sub CustomerIDTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomerIDTextBox.TextChanged
@@ -198,9 +239,9 @@ Partial Public Class FormPurchase
     End Sub
 
     ''' <summary>
-    ''' Puts the product whose code is id_from_nemu into line Rowid_from_nemu when that line holds
-    ''' the same code (typed into the grid), otherwise into a new line: purchase price, tax, one
-    ''' unit; the retail price is shown beside it.
+    ''' Puts the product whose code is id_from_nemu into line Rowid_from_nemu when that line is empty
+    ''' or holds the same code (typed into the grid), otherwise into a new line: purchase price, tax,
+    ''' one unit; the retail price is shown beside it.
     ''' </summary>
     Private Sub TimerSelectProduct_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerSelectProduct.Tick
         TimerSelectProduct.Enabled = False
@@ -208,28 +249,20 @@ Partial Public Class FormPurchase
         PIDTextBox.Text = id_from_nemu
         ToolStripButton1.PerformClick()
         If ProductsBindingSource.Count = 0 Then Exit Sub
-        Dim line As DataRow
-        If Rowid_from_nemu >= 0 And Rowid_from_nemu < PurchaseDetailsBindingSource.Count AndAlso PurchaseDetailsBindingSource(Rowid_from_nemu)("UserCode").ToString = id_from_nemu Then
-            line = PurchaseDetailsBindingSource(Rowid_from_nemu).Row
-        Else
-            DropEmptyLines()
-            line = Me.NorthwindDataSet.Purchase_Details.NewRow()
+        If Rowid_from_nemu < 0 OrElse Rowid_from_nemu >= PurchaseDetailsBindingSource.Count OrElse Not (IsDBNull(PurchaseDetailsBindingSource(Rowid_from_nemu)("ProductID")) Or PurchaseDetailsBindingSource(Rowid_from_nemu)("UserCode").ToString = id_from_nemu) Then
+            NewLine()
+            Rowid_from_nemu = PurchaseDetailsBindingSource.Count - 1
         End If
-        ' Mono's grid shows a row added under its new-row line only while it has no new-row line.
-        Order_DetailsDataGridView.AllowUserToAddRows = False
-        PurchaseDetailsBindingSource.EndEdit()
+        Dim line As DataRowView = PurchaseDetailsBindingSource(Rowid_from_nemu)
         line("UserCode") = UserCodeTextBox.Text
         line("ProductName") = ProductNameTextBox.Text
         line("UnitPrice") = Val(UnitPriceTextBox.Text)
         line("Tax") = Val(TaxTextBox.Text)
         line("ProductID") = TextBoxProductID.Text
         If IsDBNull(line("Quantity")) Then line("Quantity") = 1
-        If line.RowState = DataRowState.Detached Then Me.NorthwindDataSet.Purchase_Details.Rows.Add(line)
-        Order_DetailsDataGridView.AllowUserToAddRows = True
-        For Each row As DataGridViewRow In Order_DetailsDataGridView.Rows
-            If row.DataBoundItem IsNot Nothing AndAlso row.DataBoundItem.Row Is line Then row.Cells("UnitPrice_Orders").Value = TextBoxPrice.Text
-        Next
-        Orders_Ptotal()
+        line.EndEdit()
+        NewLine()
+        Order_DetailsDataGridView.Rows(Rowid_from_nemu).Cells("UnitPrice_Orders").Value = TextBoxPrice.Text
     End Sub
 
     Private Sub Order_DetailsDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Order_DetailsDataGridView.CellContentClick
@@ -281,20 +314,21 @@ Partial Public Class FormPurchase
         Dim dto As Double = Val(TextBoxDiscunt.Text) / 100
         If ComboBoxDiscunt.SelectedIndex = 1 Then
             Dim gross As Double = 0
-            For Each row As DataGridViewRow In Order_DetailsDataGridView.Rows
-                If Not row.IsNewRow Then gross += row.Cells("Quantity").Value * row.Cells("UnitPricePP").Value
+            For Each line As DataRowView In Lines()
+                gross += line("Quantity") * line("UnitPrice")
             Next
             dto = Val(TextBoxDiscunt.Text) / gross
         End If
-        For Each row As DataGridViewRow In Order_DetailsDataGridView.Rows
-            If Not row.IsNewRow Then row.Cells("Discount_Orders").Value = dto
+        For Each line As DataRowView In Lines()
+            line("Discount") = dto
+            line.EndEdit()
         Next
         Orders_Ptotal()
     End Sub
 
     Private Sub ButtonRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRemove.Click
         PurchaseDetailsBindingSource.RemoveCurrent()
-        Orders_Ptotal()
+        NewLine()
     End Sub
 
     ''' <summary>
@@ -313,7 +347,7 @@ Partial Public Class FormPurchase
         DropEmptyLines()
         WriteHeader()
         SaveTwo()
-        Orders_Ptotal()
+        NewLine()
     End Sub
 
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
@@ -335,30 +369,30 @@ Partial Public Class FormPurchase
     End Sub
 
     ''' <summary>
-    ''' Settles the purchase: status index 2 and Final 1, each line's quantity added to its
-    ''' product's stock and the total to the supplier's purchases, then saved (and printed).
+    ''' Settles the purchase: status index 2 and Final 1, saved; once it is saved each line's quantity
+    ''' is added to its product's stock and the total to the supplier's purchases (then printed).
     ''' </summary>
     Private Sub ButtonPayOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPayOk.Click
         DropEmptyLines()
         Orders_Ptotal()
-        For Each row As DataGridViewRow In Order_DetailsDataGridView.Rows
-            If Not row.IsNewRow Then
-                PIDTextBox.Text = row.Cells("ProductID_Orders").Value.ToString
-                ToolStripButton1.PerformClick()
-                UnitsInStockTextBox.Text = Val(UnitsInStockTextBox.Text) + row.Cells("Quantity").Value
-                UnitsInStockTextBox.DataBindings("Text").WriteValue()
-                ProductsBindingSource.EndEdit()
-                Me.ProductsTableAdapter.Update(Me.NorthwindDataSet.Products)
-            End If
-        Next
-        ConsumerOnOrderTextBox.Text = Val(ConsumerOnOrderTextBox.Text) + total_price
-        ConsumerOnOrderTextBox.DataBindings("Text").WriteValue()
-        CustomersBindingSource.EndEdit()
-        Me.CustomersTableAdapter.Update(Me.NorthwindDataSet.Customers)
         FinalTextBox.Text = "1"
         StatusComboBox.SelectedIndex = 2
         WriteHeader()
         SaveTwo()
+        If Not Me.NorthwindDataSet.HasChanges() Then
+            For Each line As DataRowView In Lines()
+                PIDTextBox.Text = line("UserCode").ToString
+                ToolStripButton1.PerformClick()
+                UnitsInStockTextBox.Text = Val(UnitsInStockTextBox.Text) + line("Quantity")
+                UnitsInStockTextBox.DataBindings("Text").WriteValue()
+                ProductsBindingSource.EndEdit()
+                Me.ProductsTableAdapter.Update(Me.NorthwindDataSet.Products)
+            Next
+            ConsumerOnOrderTextBox.Text = Math.Round(Val(ConsumerOnOrderTextBox.Text) + total_price, 2)
+            ConsumerOnOrderTextBox.DataBindings("Text").WriteValue()
+            CustomersBindingSource.EndEdit()
+            Me.CustomersTableAdapter.Update(Me.NorthwindDataSet.Customers)
+        End If
         If CheckBoxPrn.Checked Then ButtonPrint_Click(sender, e)
         PanelPay.Visible = False
     End Sub
@@ -367,10 +401,9 @@ Partial Public Class FormPurchase
     ''' Prints the purchase note on the ticket printer: one line per product, then the total.
     ''' </summary>
     Private Sub ButtonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrint.Click
-        DropEmptyLines()
         Dim PnrText As String = "No. " & OrderIDTextBox.Text & "  " & CompanyNameTextBox.Text & vbCrLf
-        For Each row As DataGridViewRow In Order_DetailsDataGridView.Rows
-            If Not row.IsNewRow Then PnrText = PnrText & row.Cells("Quantity").Value & "x" & row.Cells("UnitPricePP").FormattedValue & " " & row.Cells("ProductName_Orders").Value & "   " & row.Cells("Total_Orders").FormattedValue & vbCrLf
+        For Each line As DataRowView In Lines()
+            PnrText = PnrText & line("Quantity") & "x" & FormatNumber000(line("UnitPrice")) & " " & line("ProductName") & "   " & FormatNumber000(LineTotal(line)) & vbCrLf
         Next
         PnrText = PnrText & "Total " & SubtotalLabel1.Text & vbCrLf
         FormTicketHead.PrintTicket(PnrText, Now, Now, CheckBoxFactura.Checked)
@@ -385,16 +418,13 @@ Partial Public Class FormPurchase
     ''' into BarcodeDataSet.Barcode and are printed as FormBarcodeSelect prints them.
     ''' </summary>
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
-        DropEmptyLines()
         BarcodeDataSet.Barcode.Clear()
-        For Each row As DataGridViewRow In Order_DetailsDataGridView.Rows
-            If Not row.IsNewRow Then
-                PIDTextBox.Text = row.Cells("ProductID_Orders").Value.ToString
-                ToolStripButton1.PerformClick()
-                For n As Integer = 1 To row.Cells("Quantity").Value
-                    If TextBoxBarCode.Text <> "" Then BarcodeDataSet.Barcode.AddBarcodeRow(TextBoxProductID.Text, TextBoxBarCode.Text)
-                Next
-            End If
+        For Each line As DataRowView In Lines()
+            PIDTextBox.Text = line("UserCode").ToString
+            ToolStripButton1.PerformClick()
+            For n As Integer = 1 To line("Quantity")
+                If TextBoxBarCode.Text <> "" Then BarcodeDataSet.Barcode.AddBarcodeRow(TextBoxProductID.Text, TextBoxBarCode.Text)
+            Next
         Next
         If BarcodeDataSet.Barcode.Count = 0 Then Exit Sub
         FormBarcodeSelect.PrintBarcodes(BarcodeDataSet.Barcode)

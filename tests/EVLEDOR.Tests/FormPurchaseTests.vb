@@ -45,6 +45,91 @@ Public Class FormPurchaseTests
         WaitFor(Function() Not f.TimerSelectProduct.Enabled)
     End Sub
 
+    ''' <summary>Types a code into the grid's empty line at the end, as the cashier does.</summary>
+    Private Sub TypeCode(ByVal f As FormPurchase, ByVal code As String)
+        Dim grid = f.Order_DetailsDataGridView
+        grid.CurrentCell = grid.Rows(grid.RowCount - 1).Cells("ProductID_Orders")
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = code
+        grid.EndEdit()
+        WaitFor(Function() Not f.TimerSelectProduct.Enabled)
+    End Sub
+
+    ''' <summary>整单折扣: the percentage typed and Enter released.</summary>
+    Private Sub Discount(ByVal f As FormPurchase, ByVal percent As String)
+        f.TextBoxDiscunt.Text = percent
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.TextBoxDiscunt, New Object() {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    Private Function LineNames(ByVal f As FormPurchase) As IEnumerable(Of Object)
+        Return f.Order_DetailsDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("ProductName_Orders").Value).Where(Function(v) "" & v <> "")
+    End Function
+
+    <Fact>
+    Public Sub CodesTypedOneAfterTheOtherEachBecomeALine()
+        FreshDatabase()
+        AddProducts()
+        Dim f = OpenPurchase()
+        TypeCode(f, "A1")
+        f.ButtonSave.PerformClick()
+        TypeCode(f, "B2")
+        Assert.Equal({"Arroz", "Aceite"}, LineNames(f))
+        Assert.Equal("6.50", f.SubtotalLabel1.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SavedPurchaseReopenedFromTheListShowsItsLinesAndTotal()
+        FreshDatabase()
+        AddProducts()
+        Dim f = OpenPurchase()
+        Pick(f, "A1")
+        Pick(f, "B2")
+        Dim orderID As Integer = f.OrderIDTextBox.Text
+        f.Close()
+        Dim list = EVLEDOR.My.MyProject.Forms.FormPurchaseList
+        list.Show()
+        list.PurchaseBindingSource.Position = list.PurchaseBindingSource.Find("OrderID", orderID)
+        list.ButtonLoad.PerformClick()
+        f = OpenPurchase()
+        Assert.Equal({"Arroz", "Aceite"}, LineNames(f))
+        Assert.Equal("6.50", f.SubtotalLabel1.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TypedCodeWithADiscountIsSettledAndRaisesTheStockOnce()
+        FreshDatabase()
+        AddProducts()
+        Dim f = OpenPurchase()
+        TypeCode(f, "A1")
+        Discount(f, "10")
+        f.ButtonPrintAuto.PerformClick()
+        f.ButtonPayOk.PerformClick()
+        f.Close()
+        Dim data As New NorthwindDataSet
+        Call New NorthwindDataSetTableAdapters.ProductsTableAdapter().Fill(data.Products)
+        Call New NorthwindDataSetTableAdapters.CustomersTableAdapter().FillBy(data.Customers, "2")
+        Assert.Equal(6S, data.Products.Cast(Of NorthwindDataSet.ProductsRow)().Single(Function(p) p.UserCode = "A1").UnitsInStock)
+        Assert.Equal(2.25D, data.Customers(0).ConsumerOnPurchase)
+    End Sub
+
+    <Fact>
+    Public Sub PrintedLineAmountIsToTheCent()
+        FreshDatabase()
+        AddProducts()
+        EVLEDOR.My.MySettings.Default.TicketChn = False
+        Dim ticket = IO.Path.Combine(Application.StartupPath, "OPOSPrinter.txt")
+        IO.File.Delete(ticket)
+        Dim f = OpenPurchase()
+        Pick(f, "A1")
+        f.Order_DetailsDataGridView.Rows(0).Cells("Quantity").Value = 4
+        Discount(f, "10")
+        f.ButtonPrint.PerformClick()
+        Assert.Contains("4x2.50 Arroz   9.00" & vbCrLf, IO.File.ReadAllText(ticket))
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub PurchaseOfTwoProductsIsSavedWithItsLinesAndRaisesTheStock()
         FreshDatabase()
@@ -93,7 +178,7 @@ Public Class FormPurchaseTests
         WaitFor(Function() Not f.TimerSelectProduct.Enabled)
         Assert.Equal("Arroz", grid.Rows(0).Cells("ProductName_Orders").Value)
         Assert.Equal("Arroz", grid.Rows(1).Cells("ProductName_Orders").Value)
-        Assert.True(grid.Rows(2).IsNewRow)
+        Assert.Equal(3, grid.RowCount) ' and the empty line for the next code
         f.Close()
     End Sub
 
