@@ -393,6 +393,7 @@ Partial Public Class FormPurchase
             CustomersBindingSource.EndEdit()
             Me.CustomersTableAdapter.Update(Me.NorthwindDataSet.Customers)
         End If
+        Orders_Ptotal()
         If CheckBoxPrn.Checked Then ButtonPrint_Click(sender, e)
         PanelPay.Visible = False
     End Sub
