@@ -172,12 +172,17 @@ Partial Public Class FormOrders
     End Sub
 
     ''' <summary>
+    ''' Set by SaveTwoB once the order and its lines are written.
+    ''' </summary>
+    Private saved As Boolean
+    ''' <summary>
     ''' Saves only when there is something to save. If the first grid row has no product name, a
     ''' single-user setup exits here. In multi-user mode an existing order is instead marked with
     ''' DelTextBox 1, FinalTextBox "1" and status index 4, and a new order still goes ahead. Any
     ''' exception in this check, such as the grid having no row 0, also skips the save.
     ''' </summary>
     Private Sub SaveTwoB()
+        saved = False
         Try  ''' not save when delete all of the data rows
             If Order_DetailsDataGridView.Rows(0).Cells("ProductName_Orders").Value Is Nothing Then
                 If My.Settings.MultiUser = False Then
@@ -206,6 +211,12 @@ Partial Public Class FormOrders
 
         End Try
 
+        Try
+            Me.OrdersTableAdapter.NumberNew(Me.NorthwindDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "数据存储出现问题")
+            Exit Sub
+        End Try
         Dim ordersDataTable1 As NorthwindDataSet.OrdersDataTable
         ' GetChanges returns Nothing when no row is in that state, hence the Nothing checks before
         ' each Update and Dispose.
@@ -253,13 +264,18 @@ Partial Public Class FormOrders
                 End If
             Catch ex As Exception
                 ToolStripStatusLabelPrn.Text = "[Orders_Details]更新记录失败" & ex.Message
+                ' The lines stay pending for the next save.
+                Me.NorthwindDataSet.Orders.AcceptChanges()
+                Exit Sub
             End Try
 
 
             ' Reached only if header deletes and inserts succeeded. Otherwise the outer Catch
-            ' skips it and every change stays pending for the next save.
+            ' shows the failure and every change stays pending for the next save.
             Me.NorthwindDataSet.AcceptChanges()
+            saved = True
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "数据存储出现问题")
         Finally
             If Not (ordersDataTable1 Is Nothing) Then
                 ordersDataTable1.Dispose()
@@ -678,8 +694,10 @@ Partial Public Class FormOrders
         row.EndEdit()
         If Not (CheckBoxPrnA4.Checked And CheckBoxA4Ped.Checked) Then DocNo(AutoFactura())
         DropEmptyLines()
-        SaleStatistics()
         SaveTwoB()
+        ' A save that failed stops the payment: no drawer, no ticket, the order stays on screen.
+        If Not saved Then Exit Sub
+        SaleStatistics()
         If UsedVoucher Then
             Me.NorthwindDataSet.Vouchers.FindByVouchersID(CInt(VoucherID)).Final = "1"
             Me.VouchersTableAdapter.Update(Me.NorthwindDataSet.Vouchers)

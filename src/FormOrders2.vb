@@ -7,6 +7,10 @@ Public Class FormOrders2
     ''' </summary>
     Public paid As Boolean = False
     ''' <summary>
+    ''' Set by the save once the order and its lines are written.
+    ''' </summary>
+    Dim saved As Boolean
+    ''' <summary>
     ''' A row added through AddNew becomes the current one (Mono's BindingSource leaves the position).
     ''' </summary>
     Private Sub OrdersBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles OrdersBindingSource.ListChanged
@@ -18,6 +22,7 @@ Public Class FormOrders2
     ''' them. GetChanges returns Nothing when no row is in that state.
     ''' </summary>
     Private Sub OrdersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrdersBindingNavigatorSaveItem.Click
+        saved = False
         Try
             Me.Validate()
             ' Validate and EndEdit commit pending control edits to the rows before changes are
@@ -41,6 +46,7 @@ Public Class FormOrders2
             For i As Integer = OrdersOrderDetailsBindingSource.Count - 1 To 0 Step -1
                 If IsDBNull(OrdersOrderDetailsBindingSource(i)("UnitPrice")) Then OrdersOrderDetailsBindingSource.RemoveAt(i)
             Next
+            Me.OrdersTableAdapter.NumberNew(Me.NorthwindDataSet)
             Dim ordersDataTable As NorthwindDataSet.OrdersDataTable = Me.NorthwindDataSet.Orders.GetChanges(System.Data.DataRowState.Deleted)
             Dim orders2DataTable As NorthwindDataSet.OrdersDataTable = Me.NorthwindDataSet.Orders.GetChanges(System.Data.DataRowState.Added)
             Dim orders1DataTable As NorthwindDataSet.OrdersDataTable = Me.NorthwindDataSet.Orders.GetChanges(System.Data.DataRowState.Modified)
@@ -75,18 +81,15 @@ Public Class FormOrders2
                     End If
                 Catch ex As Exception
                     MsgBox("保存1张单子 [Orders_Details]更新记录失败 ,请在挂单界面调单 " & ex.Message, MsgBoxStyle.OkOnly, "数据存储出现问题")
-                    ' On failure the DataSet is refilled from the database, which discards every
-                    ' unsaved edit on screen.
-                    Order_DetailsTableAdapter.Fill(Me.NorthwindDataSet.Order_Details)
-                    OrdersTableAdapter.FillByTop10(Me.NorthwindDataSet.Orders)
+                    ' On failure the order stays on screen, its lines pending for the next save.
+                    Me.NorthwindDataSet.Orders.AcceptChanges()
+                    Exit Sub
                 End Try
 
-                ' Runs after the detail block even when that block failed and refilled the tables.
                 Me.NorthwindDataSet.AcceptChanges()
+                saved = True
             Catch ex As Exception
                 MsgBox("保存1张单子 [Orders/Orders_Details]更新记录失败 ,请在挂单界面调单 " & ex.Message, MsgBoxStyle.OkOnly, "数据存储出现问题")
-                Order_DetailsTableAdapter.Fill(Me.NorthwindDataSet.Order_Details)
-                OrdersTableAdapter.FillByTop10(Me.NorthwindDataSet.Orders)
             Finally
                 ' The change tables are copies built by GetChanges and are disposed whether or not
                 ' the update succeeded.
@@ -113,8 +116,6 @@ Public Class FormOrders2
 
         Catch ex As Exception
             MsgBox("保存单子 失败 ,请在挂单界面调单 " & ex.Message, MsgBoxStyle.OkOnly, "数据存储出现问题")
-            Order_DetailsTableAdapter.Fill(Me.NorthwindDataSet.Order_Details)
-            OrdersTableAdapter.FillByTop10(Me.NorthwindDataSet.Orders)
         End Try
     End Sub
     ''' <summary>
@@ -145,10 +146,11 @@ Public Class FormOrders2
     End Sub
 
     ''' <summary>
-    ''' Fills the tables, then AddNew creates the working order row. Date and customer "1" are
-    ''' written into the bound labels.
+    ''' Fills the tables, then AddNew creates the working order row (see NewOrder).
     ''' </summary>
     Private Sub FormOrders2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Joined here, after the navigator's own AddNew, so that it runs once the new row exists.
+        AddHandler BindingNavigatorAddNewItem.Click, AddressOf NewOrder
         ' Mono: entering the grid's own new row adds two lines and Enter there fails, so
         ' Orders_Ptotal keeps one empty line instead; and the grid binds its columns only when
         ' bound again once the order exists.
@@ -158,8 +160,23 @@ Public Class FormOrders2
         BindingNavigatorAddNewItem.PerformClick()
         Order_DetailsDataGridView.DataSource = Nothing
         Order_DetailsDataGridView.DataSource = OrdersOrderDetailsBindingSource
+        Orders_Ptotal()
+    End Sub
+
+    ''' <summary>
+    ''' Every new order (Load, 新添, the next one after a payment): date and customer "1" written
+    ''' into the bound labels, the entry line and the totals. A demo copy sells no order past 250,
+    ''' as 开单 (FormOrders' Load) holds it.
+    ''' </summary>
+    Private Sub NewOrder(ByVal sender As Object, ByVal e As EventArgs)
         OrderDateLabel1.Text = Now.Date
         CustomerIDLabel1.Text = "1"
+        If My.Settings.IamLanderix = True And OrderIDTextBox.Text > 250 Then
+            MsgBox("演示版过期，如果您对本系统满意。请向经销商注册.")
+            OrdersBindingSource.RemoveCurrent()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
+            Exit Sub
+        End If
         Orders_Ptotal()
     End Sub
 
@@ -649,9 +666,10 @@ Public Class FormOrders2
     End Sub
 
     ''' <summary>
-    ''' Closes a paid sale and starts the next one. Order matters: the drawer opens, then
-    ''' PrintAuto22 assigns the number and saves, then PrnDay prints. PrnDay decides invoice layout
-    ''' from FacturaIDTextBox, so numbering must come first.
+    ''' Closes a paid sale and starts the next one. Order matters: PrintAuto22 assigns the number
+    ''' and saves, then the drawer opens, then PrnDay prints. PrnDay decides invoice layout
+    ''' from FacturaIDTextBox, so numbering must come first. A save that failed (its message
+    ''' shown) stops the payment: no drawer, no ticket, the order stays on screen.
     ''' </summary>
     Sub PrintAuto()
         Try
@@ -662,6 +680,17 @@ Public Class FormOrders2
                 ' string arithmetic. Example: total 50, card 20, other 5 gives cash 25.
                 TextBoxPay.Text = FormPay.TextBoxTTOTAL.Text - FormPay.TextBoxVISA.Text - FormPay.TextBoxOthers.Text
                 FinalTextBox.Text = 1
+                Try
+                    My.Computer.FileSystem.WriteAllText("Log.txt", Now + "  开始设定发票号码" + vbCrLf, True)
+                Catch ex As Exception
+
+                End Try
+                PrintAuto22(True)
+                If Not saved Then
+                    paid = False
+                    StatusComboBox.SelectedIndex = 0
+                    Exit Sub
+                End If
                 Try
                     ' Log.txt is appended relative to the working directory. Logging failures are
                     ' ignored so they never stop the sale.
@@ -681,12 +710,6 @@ Public Class FormOrders2
 
                 End Try
                 Try
-                    My.Computer.FileSystem.WriteAllText("Log.txt", Now + "  开始设定发票号码" + vbCrLf, True)
-                Catch ex As Exception
-
-                End Try
-                Try
-                    PrintAuto22(True)
                     Try
                         My.Computer.FileSystem.WriteAllText("Log.txt", Now + "  设定发票号码结束，打印开始" + vbCrLf, True)
                     Catch ex As Exception
@@ -712,8 +735,6 @@ Public Class FormOrders2
             ' This runs whether or not paid is set, so the screen always moves on to a fresh order
             ' with totals recomputed.
             BindingNavigatorAddNewItem.PerformClick()
-            OrderDateLabel1.Text = Now.Date
-            CustomerIDLabel1.Text = "1"
             Try
                 My.Computer.FileSystem.WriteAllText("Log.txt", Now + "  Orders_Ptotal" + vbCrLf, True)
             Catch ex As Exception

@@ -90,4 +90,68 @@ Public Class FormOrders2Tests
         Assert.False(File.Exists(Ticket))
         f.Close()
     End Sub
+    <Fact>
+    Public Sub NewOrderFromTheNavigatorTakesATypedPriceAsALineWithItsTotal()
+        Dim f = SellTwoLines()
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Assert.Equal("0.00", f.SubtotalLabel1.Text)
+        TypeIn(f.Order_DetailsDataGridView, 0, "UnitPrice_Orders", "4.00")
+        TypeIn(f.Order_DetailsDataGridView, 0, "Quantity_Orders", "3")
+        Assert.Equal("Articulo 4.00 Euros", f.Order_DetailsDataGridView.Rows(0).Cells("ProductName_Orders").Value)
+        Assert.Equal("12.00", f.SubtotalLabel1.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ADemoCopyHoldingOrder250SellsNoOrder251()
+        FreshDatabase()
+        Dim data As New NorthwindDataSet
+        Dim orders As New NorthwindDataSetTableAdapters.OrdersTableAdapter
+        Dim order = data.Orders.NewOrdersRow()
+        order.OrderID = 250
+        data.Orders.AddOrdersRow(order)
+        orders.Update(data.Orders)
+        MessageBoxes.AnswerWith(DialogResult.OK)
+        Dim f = Global.EVLEDOR.My.MyProject.Forms.FormOrders2
+        f.Show()
+        Application.DoEvents()
+        Assert.Contains("演示版过期，如果您对本系统满意。请向经销商注册.", MessageBoxes.Texts)
+        Assert.False(f.Visible)
+        orders.FillByTop10(data.Orders)
+        Assert.Empty(data.Orders.Select("OrderID > 250"))
+    End Sub
+
+    ''' <summary>Another window (开单) saves its new order, with a line, under the number this window gave its sale.</summary>
+    <Fact>
+    Public Sub ASaleWhoseNumberAnotherWindowSavedIsSavedUnderAFreeNumberWithItsLines()
+        Dim f = SellTwoLines()
+        Dim taken As Integer = f.OrdersBindingSource.Current("OrderID")
+        Dim other As New NorthwindDataSet
+        Dim orders As New NorthwindDataSetTableAdapters.OrdersTableAdapter
+        Dim details As New NorthwindDataSetTableAdapters.Order_DetailsTableAdapter
+        details.Fill(other.Order_Details)
+        Dim order = other.Orders.NewOrdersRow()
+        order.OrderID = taken
+        other.Orders.AddOrdersRow(order)
+        Dim line = other.Order_Details.NewOrder_DetailsRow()
+        line.OrderID = taken
+        line.ProductName = "Other"
+        other.Order_Details.AddOrder_DetailsRow(line)
+        orders.Update(other.Orders)
+        details.Update(other.Order_Details)
+
+        MessageBoxes.AnswerWith(DialogResult.OK)
+        Cash = "20"
+        PayWatch.Start()
+        f.ToolStripButtonPrint.PerformClick()
+        f.Close()
+        Assert.Empty(MessageBoxes.Texts)
+        orders.FillByTop10(other.Orders)
+        details.Fill(other.Order_Details)
+        Dim sale = CType(other.Orders.Select("Status = '已结账'").Single(), NorthwindDataSet.OrdersRow)
+        Assert.NotEqual(taken, sale.OrderID)
+        Assert.Equal(2, other.Order_Details.Select("OrderID = " & sale.OrderID).Length)
+        Assert.Equal("Other", other.Order_Details.Select("OrderID = " & taken).Single()("ProductName"))
+        Assert.Contains("2x3.50", File.ReadAllText(Ticket))
+    End Sub
 End Class
