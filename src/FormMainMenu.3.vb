@@ -233,7 +233,7 @@ Partial Public Class FormMainMenu
         Dim orderID As Object = OrderingMainTableAdapter.ScalarQueryOrdringByC_No(TxtBoxInput.Text)
         If orderID IsNot Nothing Then
             ModuleGlobal.Ordering_customer_id = orderID
-            FormOrders.Show()
+            FormOrders.ShowChosen()
         ElseIf Me.CustomersTableAdapter.ScalarQueryCID(TxtBoxInput.Text) IsNot Nothing Then
             TxtBoxInput.Text = ""
             ModuleGlobal.Ordering_customer_id = 0
@@ -247,14 +247,14 @@ Partial Public Class FormMainMenu
     Private Sub OrderingMainDataGridView_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles OrderingMainDataGridView.CellMouseClick
         If e.RowIndex >= 0 Then
             ModuleGlobal.Ordering_customer_id = OrderingMainDataGridView.Rows(e.RowIndex).Cells("OrderID").Value
-            FormOrders.Show()
+            FormOrders.ShowChosen()
         End If
     End Sub
 
     Private Sub OrderingMainDataGridView_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles OrderingMainDataGridView.KeyUp
         If e.KeyCode = Keys.Enter And OrderingMainDataGridView.CurrentRow IsNot Nothing Then
             ModuleGlobal.Ordering_customer_id = OrderingMainDataGridView.CurrentRow.Cells("OrderID").Value
-            FormOrders.Show()
+            FormOrders.ShowChosen()
         End If
     End Sub
 

@@ -12,7 +12,7 @@ Public Class FormOrdering
     Private Sub ButtonLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLoad.Click, OrderingMainDataGridView.CellMouseDoubleClick
         If OrderingMainBindingSource.Current Is Nothing Then Exit Sub
         Ordering_customer_id = CType(OrderingMainBindingSource.Current, DataRowView)("OrderID")
-        FormOrders.Show()
+        FormOrders.ShowChosen()
     End Sub
 
     ''' <summary>

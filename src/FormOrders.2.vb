@@ -381,6 +381,20 @@ Partial Public Class FormOrders
     End Sub
 
     ''' <summary>
+    ''' Shows the order a caller has just chosen: an open sale window is closed (and saved) first, so that
+    ''' Load, with its demo check, runs on the chosen order.
+    ''' </summary>
+    Public Shared Sub ShowChosen()
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is FormOrders Then
+                f.Close()
+                Exit For
+            End If
+        Next
+        My.Forms.FormOrders.Show()
+    End Sub
+
+    ''' <summary>
     ''' Orders_Format is set before FormProduct is shown. Hiding rather than closing keeps this
     ''' order loaded and does not trigger the save on close.
     ''' </summary>
@@ -634,13 +648,16 @@ Partial Public Class FormOrders
     End Sub
 
     ''' <summary>
-    ''' Voids the order ("被注销"), marked as SaveTwoB marks an emptied one, saves it and closes.
+    ''' Voids the order ("被注销", written into the row as ButtonPayOk writes its status), marked as
+    ''' SaveTwoB marks an emptied one, saves it and closes.
     ''' </summary>
     Private Sub ButtonRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRemove.Click
         DropEmptyLines()
-        DelTextBox.Text = 1
-        FinalTextBox.Text = "1"
-        StatusComboBox.SelectedIndex = 3
+        Dim row As DataRowView = Me.OrdersBindingSource.Current
+        row("Del") = "1"
+        row("Final") = "1"
+        row("Status") = StatusComboBox.Items(3)
+        row.EndEdit()
         SaveTwoB()
         printed = True
         Me.Close()
@@ -661,9 +678,14 @@ Partial Public Class FormOrders
     ''' Finishes the sale: the amounts go into the order (Cash is what VISA, others and the voucher
     ''' leave of the amount due), status "已结账", an invoice or delivery-note number, save, voucher
     ''' used up, drawer, ticket. Then the window closes, or with "连续开单" (Restaurant False) a new
-    ''' order starts.
+    ''' order starts, held to Load's demo check. A payment short of the amount due settles nothing.
     ''' </summary>
     Private Sub ButtonPayOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPayOk.Click
+        If Num(TextBoxChange.Text) < 0 Then
+            TextBoxPay.Focus()
+            TextBoxPay.SelectAll()
+            Exit Sub
+        End If
         Me.OrdersBindingSource.EndEdit()
         Dim row As DataRowView = Me.OrdersBindingSource.Current
         row("Cash") = Num(TextBoxTTOTAL.Text) - Num(TextBoxVISA.Text) - Num(TextBoxOthers.Text) - Vouchers
@@ -678,8 +700,8 @@ Partial Public Class FormOrders
         row.EndEdit()
         If Not (CheckBoxPrnA4.Checked And CheckBoxA4Ped.Checked) Then DocNo(AutoFactura())
         DropEmptyLines()
-        SaleStatistics()
         SaveTwoB()
+        SaleStatistics()
         If UsedVoucher Then
             Me.NorthwindDataSet.Vouchers.FindByVouchersID(CInt(VoucherID)).Final = "1"
             Me.VouchersTableAdapter.Update(Me.NorthwindDataSet.Vouchers)
@@ -695,6 +717,12 @@ Partial Public Class FormOrders
             printed = False
             payok = False
             Me.BindingNavigatorAddNewItem.PerformClick()
+            If My.Settings.IamLanderix = True And Val(OrderIDTextBox.Text) > 250 Then
+                MsgBox("演示版过期，如果您对本系统满意。请向经销商注册.")
+                close_nosure = True
+                Me.Close()
+                Exit Sub
+            End If
             CustomerIDTextBox.Text = "1"
             OrderDateTextBox.Text = Today()
             TextBoxEmploye.Text = EmployeName
@@ -707,12 +735,12 @@ Partial Public Class FormOrders
     ''' its sales; the total adds to the customer's consumption.
     ''' </summary>
     Private Sub SaleStatistics()
-        For Each line As DataGridViewRow In Order_DetailsDataGridView.Rows
-            If line.IsNewRow OrElse "" & line.Cells("ProductID_Orders").Value.ToString = "" Then Continue For
-            Me.ProductsTableAdapter.FillByPID(Me.NorthwindDataSet.Products, line.Cells("ProductID_Orders").Value, line.Cells("ProductID_Orders").Value)
+        For Each line As DataRowView In Order_DetailsBindingSource
+            If "" & line("UserCode").ToString = "" Then Continue For
+            Me.ProductsTableAdapter.FillByPID(Me.NorthwindDataSet.Products, line("UserCode"), line("UserCode"))
             If Me.NorthwindDataSet.Products.Count = 0 Then Continue For
             Dim product As NorthwindDataSet.ProductsRow = Me.NorthwindDataSet.Products(0)
-            Dim quantity As Double = Num("" & line.Cells("Quantity_Orders").Value.ToString)
+            Dim quantity As Double = Num("" & line("Quantity").ToString)
             If Not (My.Settings.FacturaNoStock And Val(FacturaIDTextBox.Text) > 0) Then product.UnitsInStock = Val("" & product("UnitsInStock").ToString) - quantity
             product.UnitsOnOrder = Val("" & product("UnitsOnOrder").ToString) + quantity
             product.EndEdit()
@@ -884,8 +912,8 @@ Partial Public Class FormOrders
         Dim dto As Double = Num(TextBoxDiscunt.Text) / 100
         If ComboBoxDiscunt.SelectedIndex = 1 Then
             Dim all As Double = 0
-            For Each r As DataGridViewRow In Order_DetailsDataGridView.Rows
-                all += Num("" & r.Cells("TotalOriginal").Value)
+            For Each line As DataRowView In Order_DetailsBindingSource
+                all += Num("" & line("Quantity").ToString) * Num("" & line("UnitPrice").ToString)
             Next
             If all <> 0 Then dto = Num(TextBoxDiscunt.Text) / all
         End If
@@ -940,7 +968,8 @@ Partial Public Class FormOrders
 
     ''' <summary>
     ''' Numbers the order unless it has an invoice number: an invoice number when Factura, else a
-    ''' delivery-note number when it has none (FormOrders2.PrintTicket's rule; 1 when the query fails).
+    ''' delivery-note number when it has none, its FacturaID 0 (FormOrders2.PrintTicket's rule; 1 when the
+    ''' query fails).
     ''' </summary>
     Private Sub DocNo(ByVal Factura As Boolean)
         If FacturaIDTextBox.Text <> "" And FacturaIDTextBox.Text <> "0" Then Exit Sub
@@ -951,6 +980,7 @@ Partial Public Class FormOrders
                 FacturaIDTextBox.Text = 1
             End Try
         ElseIf AlbaranIDTextBox.Text = "" Or AlbaranIDTextBox.Text = "0" Then
+            FacturaIDTextBox.Text = 0
             Try
                 AlbaranIDTextBox.Text = OrdersTableAdapter.ScalarQueryAlbaranID
             Catch ex As Exception

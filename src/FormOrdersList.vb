@@ -24,7 +24,7 @@ Public Class FormOrdersList
     Private Sub ButtonLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLoad.Click, OrdersDataGridView.CellMouseDoubleClick
         If OrderSubtotalsDayNewBindingSource.Current Is Nothing Then Exit Sub
         OrderID = CType(OrderSubtotalsDayNewBindingSource.Current, DataRowView)("OrderID").ToString
-        FormOrders.Show()
+        FormOrders.ShowChosen()
         Me.Close()
     End Sub
 End Class

@@ -164,6 +164,7 @@ Partial Public Class FormReportNew
         End If
         ' This runs even when the deletion failed, because the exceptions above are swallowed.
         Chaxun()
+        OrderID = Nothing
     End Sub
 
     ''' <summary>

@@ -197,4 +197,112 @@ Public Class FormOrdersTests
         f.Close()
     End Sub
 
+    ''' <summary>Pays the open ticket with this much cash.</summary>
+    Private Sub Pay(ByVal f As FormOrders, ByVal cash As String)
+        f.ButtonClose.PerformClick()
+        f.TextBoxPay.Text = cash
+        f.ButtonPayOk.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub AReopenedHeldOrderWithAnEditedQuantityIsPaidAndMovesStockOnce()
+        NewData()
+        Dim f As FormOrders = OpenSale()
+        f.Close()
+        Ordering_customer_id = SavedOrders()(0)("OrderID")
+        f = Open()
+        TypeCell(f.Order_DetailsDataGridView, "Quantity_Orders", 0, "3")
+        Pay(f, "35")
+        Assert.Equal("已结账", SavedOrders()(0)("Status"))
+        Dim ds As New NorthwindDataSet
+        Call New ProductsTableAdapter().Fill(ds.Products)
+        Assert.Equal({-3, -1}, ds.Products.Select("", "UserCode").Select(Function(p) CInt(p("UnitsInStock"))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub APaymentShortOfTheDueLeavesTheOrderUnpaid()
+        NewData()
+        Dim f As FormOrders = OpenSale()
+        Pay(f, "24.99")
+        Assert.True(f.PanelPay.Visible)
+        Assert.Same(f.TextBoxPay, f.ActiveControl)
+        f.Close()
+        Assert.Equal("服务中", SavedOrders()(0)("Status"))
+    End Sub
+
+    <Fact>
+    Public Sub WithContinuousSalesTheDemoSellsNoOrderPast250()
+        Dim ds As NorthwindDataSet = NewData()
+        ds.Orders.AddOrdersRow(ds.Orders.NewOrdersRow())
+        ds.Orders(0).OrderID = 249
+        Call New OrdersTableAdapter().Update(ds.Orders)
+        EVLEDOR.My.MySettings.Default.Restaurant = False
+        MessageBoxes.AnswerWith(DialogResult.OK)
+        Dim f As FormOrders = OpenSale()
+        Pay(f, "25")
+        Assert.True(f.IsDisposed)
+        Assert.Contains("演示版过期，如果您对本系统满意。请向经销商注册.", MessageBoxes.Texts)
+        Assert.Equal(250, CInt(SavedOrders().Last()("OrderID")))
+    End Sub
+
+    <Fact>
+    Public Sub APaidDeliveryNoteReopensFromTheOrderListAndTurnsIntoAnInvoice()
+        NewData()
+        EVLEDOR.My.MySettings.Default.INVOICE_PERCENT = 0
+        Authority_DelDB = False
+        Pay(OpenSale(), "25")
+        Dim o As DataRow = SavedOrders()(0)
+        Assert.True(Val("" & o("AlbaranID")) > 0)
+        ' A sale window is open when the order is chosen: it gives way to the chosen order.
+        Dim f As FormOrders = EVLEDOR.My.MyProject.Forms.FormOrders
+        f.Show()
+        Dim list As FormOrdersList = EVLEDOR.My.MyProject.Forms.FormOrdersList
+        list.Show()
+        list.OrderSubtotalsDayNewBindingSource.Position = list.OrderSubtotalsDayNewBindingSource.Find("OrderID", o("OrderID"))
+        list.ButtonLoad.PerformClick()
+        f = EVLEDOR.My.MyProject.Forms.FormOrders
+        Assert.Equal(o("OrderID").ToString, f.OrderIDTextBox.Text)
+        Assert.True(f.ButtonTFac.Visible)
+        EVLEDOR.My.MySettings.Default.TicketChn = False
+        Dim printed As String = IO.Path.Combine(Application.StartupPath, "OPOSPrinter.txt")
+        IO.File.Delete(printed)
+        f.ButtonTFac.PerformClick()
+        f.Close()
+        Dim factura As String = "" & SavedOrders()(0)("FacturaID")
+        Assert.True(Val(factura) > 0)
+        Assert.Contains("Factura " & factura, IO.File.ReadAllText(printed))
+    End Sub
+
+    <Fact>
+    Public Sub AVoidedTicketIsSavedVoidAndLeavesTheHeldList()
+        NewData()
+        OpenSale().ButtonRemove.PerformClick()
+        Dim o As DataRow = SavedOrders()(0)
+        Assert.Equal("被注销", o("Status"))
+        Assert.Equal("1", o("Final"))
+        Dim held As New NorthwindDataSet.OrderingMainDataTable
+        Call New OrderingMainTableAdapter().Fill(held)
+        Assert.Equal(0, held.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AfterADeletionInTheDayReportANewSaleOpens()
+        NewData()
+        Pay(OpenSale(), "25")
+        Authority_ReportHide = True
+        Authority_DelDB = True
+        Dim r As FormReportNew = EVLEDOR.My.MyProject.Forms.FormReportNew
+        r.Show()
+        r.CheckBoxAdv.Checked = True
+        r.ButtonDayF.PerformClick()
+        r.ButtonDEL.PerformClick()
+        Assert.Equal(0, SavedOrders().Length)
+        Dim f As FormOrders = Open()
+        Assert.True(f.Visible)
+        Assert.Equal("2", f.OrderIDTextBox.Text)
+        f.Close()
+        r.Close()
+        Authority_DelDB = False
+    End Sub
+
 End Class
