@@ -535,6 +535,7 @@ Partial Public Class FormOrders
     Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
         DropEmptyLines()
         SaveTwoB()
+        NewLine()
     End Sub
 
     ''' <summary>

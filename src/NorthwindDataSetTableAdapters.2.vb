@@ -1727,7 +1727,7 @@ Namespace NorthwindDataSetTableAdapters
             Me._commandCollection(0) = New SqliteCommand
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT d.OrderID, d.ProductName, p.ProductName2, o.OrderDate, o.FacturaID, o.AlbaranID, d.UnitPrice, "& _ 
-                    "d.Quantity, d.UnitPrice * d.Quantity * (1 - IFNULL(d.Discount, 0)) AS Subtotal, o.RequiredDate, "& _ 
+                    "d.Quantity, ROUND(d.UnitPrice * d.Quantity * (1 - IFNULL(d.Discount, 0)), 2) AS Subtotal, o.RequiredDate, "& _ 
                     "c.CompanyName, c.ContactName, c.Phone, d.Discount, o.Cash FROM (([Order Details] d INNER JOIN Orders o ON "& _ 
                     "o.OrderID = d.OrderID) LEFT JOIN Products p ON p.ProductID = d.ProductID) LEFT JOIN Customers c ON "& _ 
                     "c.CustomerID = o.CustomerID ORDER BY d.OrderID, d.ID"
@@ -2133,7 +2133,7 @@ Namespace NorthwindDataSetTableAdapters
             Me._commandCollection(0) = New SqliteCommand
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT d.OrderID, d.ProductName, p.ProductName2, o.OrderDate, o.FacturaID, o.AlbaranID, d.UnitPrice, "& _ 
-                    "d.Quantity, d.UnitPrice * d.Quantity * (1 - IFNULL(d.Discount, 0)) AS Subtotal, o.RequiredDate, "& _ 
+                    "d.Quantity, ROUND(d.UnitPrice * d.Quantity * (1 - IFNULL(d.Discount, 0)), 2) AS Subtotal, o.RequiredDate, "& _ 
                     "c.CompanyName, c.ContactName, c.Phone, d.Discount, o.Cash FROM (([Purchase Details] d INNER JOIN Purchase o "& _ 
                     "ON o.OrderID = d.OrderID) LEFT JOIN Products p ON p.ProductID = d.ProductID) LEFT JOIN Customers c ON "& _ 
                     "c.CustomerID = o.CustomerID ORDER BY d.OrderID, d.ID"

@@ -197,6 +197,16 @@ Public Class FormOrdersTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub ACodeTypedAfterSavingBecomesANewLine()
+        NewData()
+        Dim f As FormOrders = OpenSale()
+        f.ButtonSave.PerformClick()
+        TypeCell(f.Order_DetailsDataGridView, "ProductID_Orders", f.Order_DetailsDataGridView.RowCount - 1, "A1")
+        Assert.Equal(FormatNumber000(35), f.SubtotalLabel1.Text)
+        f.Close()
+    End Sub
+
     ''' <summary>Pays the open ticket with this much cash.</summary>
     Private Sub Pay(ByVal f As FormOrders, ByVal cash As String)
         f.ButtonClose.PerformClick()
