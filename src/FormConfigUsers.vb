@@ -5,6 +5,8 @@ Public Class FormConfigUsers
     End Sub
 
     Private Sub ConfigBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfigBindingNavigatorSaveItem.Click
+        ' Mono doesn't implement Validate: a box ticked in the grid is written to its row by ending the edit.
+        ConfigDataGridView.EndEdit()
         Me.Validate()
         Me.ConfigBindingSource.EndEdit()
         Me.ConfigTableAdapter.Update(Me.NorthwindDataSet.Config)

@@ -119,7 +119,10 @@ Public Class OtherFormsTests
         u.BindingNavigatorAddNewItem.PerformClick()
         TypeCell(u.ConfigDataGridView, "UserID", "clerk")
         TypeCell(u.ConfigDataGridView, "UserPW", "123")
-        u.ConfigDataGridView.CurrentRow.Cells("ReportDay").Value = True
+        ' Ticked as a click does: the box changes while the cell is in edit.
+        u.ConfigDataGridView.CurrentCell = u.ConfigDataGridView.CurrentRow.Cells("ReportDay")
+        u.ConfigDataGridView.BeginEdit(True)
+        CType(u.ConfigDataGridView.CurrentCell, DataGridViewCheckBoxCell).EditingCellFormattedValue = True
         u.ConfigBindingNavigatorSaveItem.PerformClick()
         u.Close()
 
