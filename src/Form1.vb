@@ -3,6 +3,7 @@ Public Class Form1
     Private Sub PurchaseBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseBindingNavigatorSaveItem.Click
         ' Validate and EndEdit commit the grid's pending cell edit to the row first, otherwise
         ' Update misses it.
+        PurchaseDataGridView.EndEdit()
         Me.Validate()
         Me.PurchaseBindingSource.EndEdit()
         Me.PurchaseTableAdapter.Update(Me.NorthwindDataSet.Purchase)

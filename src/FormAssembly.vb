@@ -5,6 +5,7 @@ Public Class FormAssembly
     End Sub
 
     Private Sub AssemblyBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AssemblyBindingNavigatorSaveItem.Click
+        AssemblyDataGridView.EndEdit()
         Me.Validate()
         Me.AssemblyBindingSource.EndEdit()
         Me.AssemblyTableAdapter.Update(Me.NorthwindDataSet._Assembly)

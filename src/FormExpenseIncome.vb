@@ -5,6 +5,7 @@ Public Class FormExpenseIncome
     End Sub
 
     Private Sub ExpenseIncomeBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExpenseIncomeBindingNavigatorSaveItem.Click
+        ExpenseIncomeDataGridView.EndEdit()
         Me.Validate()
         Me.ExpenseIncomeBindingSource.EndEdit()
         Me.ExpenseIncomeTableAdapter.Update(Me.NorthwindDataSet.ExpenseIncome)

@@ -10,6 +10,7 @@ Public Class FormMenu
             Try
                 ' Validate and EndEdit push pending control and row edits into the DataSet before
                 ' Update sends it. Without the right, the save does nothing and gives no message.
+                ProductsDataGridView.EndEdit()
                 Me.Validate()
                 Me.ProductsBindingSource.EndEdit()
                 Me.ProductsTableAdapter.Update(Me.NorthwindDataSet.Products)

@@ -5,6 +5,7 @@ Public Class FormStreeName
     End Sub
 
     Private Sub StreeNameBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StreeNameBindingNavigatorSaveItem.Click
+        StreeNameDataGridView.EndEdit()
         Me.Validate()
         Me.StreeNameBindingSource.EndEdit()
         Me.StreeNameTableAdapter.Update(Me.NorthwindDataSet.StreeName)

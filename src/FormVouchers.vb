@@ -5,6 +5,7 @@ Public Class FormVouchers
     End Sub
 
     Private Sub VouchersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VouchersBindingNavigatorSaveItem.Click
+        VouchersDataGridView.EndEdit()
         Me.Validate()
         Me.VouchersBindingSource.EndEdit()
         Me.VouchersTableAdapter.Update(Me.NorthwindDataSet.Vouchers)

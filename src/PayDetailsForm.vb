@@ -23,6 +23,8 @@ Public Class PayDetailsForm
     End Sub
 
     Private Sub PayDetailsText_CustomersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PayDetailsText_CustomersBindingNavigatorSaveItem.Click
+        PayDetailsText_CustomersDataGridView.EndEdit()
+        PayDetails_CustomersDataGridView.EndEdit()
         Me.Validate()
         Me.PayDetails_CustomersBindingSource.EndEdit()
         Me.PayDetailsText_CustomersBindingSource.EndEdit()

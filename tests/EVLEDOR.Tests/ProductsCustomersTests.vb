@@ -92,6 +92,22 @@ Public Class ProductsCustomersTests
     End Sub
 
     <Fact>
+    Public Sub APriceStillBeingTypedInTheGridIsSavedByTheToolbar()
+        FreshDatabase()
+        AddProducts({"A1", "Apple", 1, 4, 2})
+        Authority_EditProduct = True
+        Dim f As New FormMenu
+        f.Show()
+        Application.DoEvents()
+        f.ProductsDataGridView.CurrentCell = f.ProductsDataGridView("UnitPrice", 0)
+        f.ProductsDataGridView.BeginEdit(True)
+        f.ProductsDataGridView.EditingControl.Text = "3.5"
+        f.ProductsBindingNavigatorSaveItem.PerformClick()
+        f.Close()
+        Assert.Equal(3.5D, New ProductsTableAdapter().GetData()(0)("UnitPrice"))
+    End Sub
+
+    <Fact>
     Public Sub WithoutTheRightFormMenuNeitherEditsNorSaves()
         FreshDatabase()
         AddProducts({"A1", "Apple", 1, 4, 2})
