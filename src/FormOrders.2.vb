@@ -562,12 +562,13 @@ Partial Public Class FormOrders
     End Sub
 
     ''' <summary>
-    ''' One shot after Load: the ticket grid is bound now that the order is loaded (see Sub New), the
-    ''' totals are shown and the cursor goes to the empty line at the end.
+    ''' Once Load has run (it ticks until then, also in a window made long before it is shown): the
+    ''' ticket grid is bound now that the order is loaded (see Sub New), the totals are shown and the
+    ''' cursor goes to the empty line at the end.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Timer1.Enabled = False
         If Loadok Then
+            Timer1.Enabled = False
             Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
             Order_DetailsDataGridView.Focus()
             NewLine()

@@ -158,8 +158,8 @@ Partial Public Class FormPurchase
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Timer1.Enabled = False
         If Not Loadok Then Exit Sub
+        Timer1.Enabled = False
         Order_DetailsDataGridView.DataSource = PurchaseDetailsBindingSource
         Order_DetailsDataGridView.Focus()
         NewLine()

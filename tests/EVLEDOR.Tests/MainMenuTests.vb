@@ -97,6 +97,51 @@ Public Class MainMenuTests
     End Sub
 
     <Fact>
+    Public Sub AHeldOrderChosenAfterTheDemoRefusedANewSaleShowsItsLine()
+        FreshDatabase()
+        Dim data As New NorthwindDataSet
+        For Each id As Integer In {5, 250}
+            Dim row = data.Orders.NewOrdersRow()
+            row.OrderID = id
+            row.CustomerID = "1"
+            row.OrderDate = Today
+            row.Status = If(id = 5, "服务中", "已结账")
+            data.Orders.AddOrdersRow(row)
+        Next
+        Dim line = data.Order_Details.NewOrder_DetailsRow()
+        line.OrderID = 5
+        line.ProductName = "Apple"
+        line.UnitPrice = 2.5
+        line.Quantity = 2
+        line.Discount = 0
+        data.Order_Details.AddOrder_DetailsRow(line)
+        Call New NorthwindDataSetTableAdapters.OrdersTableAdapter().Update(data.Orders)
+        Call New NorthwindDataSetTableAdapters.Order_DetailsTableAdapter().Update(data.Order_Details)
+        Dim main As New FormMainMenu
+        main.Show()
+        MessageBoxes.AnswerWith(DialogResult.OK)
+        main.ToolStripButtonSale.PerformClick()
+        Assert.Contains("演示版过期，如果您对本系统满意。请向经销商注册.", MessageBoxes.Texts)
+        ' The window that 开单's Activate made lives unshown a while, then order 5 is clicked in the held-order panel.
+        Dim until As Date = Now.AddMilliseconds(300)
+        Do While Now < until
+            Application.DoEvents()
+        Loop
+        Dim click As New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.OrderingMainDataGridView, {click})
+        Dim sale = EVLEDOR.My.MyProject.Forms.FormOrders
+        until = Now.AddSeconds(5)
+        Do While sale.Timer1.Enabled And Now < until
+            Application.DoEvents()
+        Loop
+        Assert.Equal("5", sale.OrderIDTextBox.Text)
+        Assert.Equal("Apple", sale.Order_DetailsDataGridView.Rows(0).Cells("ProductName_Orders").Value)
+        Assert.Equal(FormatNumber000(5), sale.SubtotalLabel1.Text)
+        sale.Close()
+        main.Close()
+    End Sub
+
+    <Fact>
     Public Sub BackupItemOpensTheSettingsOnTheirBackupPage()
         FreshDatabase()
         Authority_DelDB = True
