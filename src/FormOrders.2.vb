@@ -398,11 +398,12 @@ Partial Public Class FormOrders
 
     ''' <summary>
     ''' Shows the order a caller has just chosen: an open sale window is closed (and saved) first, so that
-    ''' Load, with its demo check, runs on the chosen order.
+    ''' Load, with its demo check, runs on the chosen order. (A window refused in its Load stays listed,
+    ''' disposed, in Mono's OpenForms.)
     ''' </summary>
     Public Shared Sub ShowChosen()
         For Each f As Form In Application.OpenForms
-            If TypeOf f Is FormOrders Then
+            If TypeOf f Is FormOrders AndAlso Not f.IsDisposed Then
                 f.Close()
                 Exit For
             End If

@@ -100,12 +100,12 @@ Public Class MainMenuTests
     Public Sub AHeldOrderChosenAfterTheDemoRefusedANewSaleShowsItsLine()
         FreshDatabase()
         Dim data As New NorthwindDataSet
-        For Each id As Integer In {5, 250}
+        For Each id As Integer In {5, 6, 250}
             Dim row = data.Orders.NewOrdersRow()
             row.OrderID = id
             row.CustomerID = "1"
             row.OrderDate = Today
-            row.Status = If(id = 5, "服务中", "已结账")
+            row.Status = If(id < 250, "服务中", "已结账")
             data.Orders.AddOrdersRow(row)
         Next
         Dim line = data.Order_Details.NewOrder_DetailsRow()
@@ -137,6 +137,12 @@ Public Class MainMenuTests
         Assert.Equal("5", sale.OrderIDTextBox.Text)
         Assert.Equal("Apple", sale.Order_DetailsDataGridView.Rows(0).Cells("ProductName_Orders").Value)
         Assert.Equal(FormatNumber000(5), sale.SubtotalLabel1.Text)
+        ' The other held order, chosen while order 5 is open, takes its place (the refused window is no sale window).
+        Dim other As String = main.OrderingMainDataGridView.Rows(1).Cells("OrderID").Value.ToString
+        click = New DataGridViewCellMouseEventArgs(0, 1, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.OrderingMainDataGridView, {click})
+        sale = EVLEDOR.My.MyProject.Forms.FormOrders
+        Assert.Equal(other, sale.OrderIDTextBox.Text)
         sale.Close()
         main.Close()
     End Sub
