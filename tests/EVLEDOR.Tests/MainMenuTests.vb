@@ -127,8 +127,8 @@ Public Class MainMenuTests
         Do While Now < until
             Application.DoEvents()
         Loop
-        Dim click As New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.OrderingMainDataGridView, {click})
+        Dim clickRow = Sub(row As Integer) GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.OrderingMainDataGridView, {New DataGridViewCellMouseEventArgs(0, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+        clickRow(0)
         Dim sale = EVLEDOR.My.MyProject.Forms.FormOrders
         until = Now.AddSeconds(5)
         Do While sale.Timer1.Enabled And Now < until
@@ -139,8 +139,7 @@ Public Class MainMenuTests
         Assert.Equal(FormatNumber000(5), sale.SubtotalLabel1.Text)
         ' The other held order, chosen while order 5 is open, takes its place (the refused window is no sale window).
         Dim other As String = main.OrderingMainDataGridView.Rows(1).Cells("OrderID").Value.ToString
-        click = New DataGridViewCellMouseEventArgs(0, 1, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.OrderingMainDataGridView, {click})
+        clickRow(1)
         sale = EVLEDOR.My.MyProject.Forms.FormOrders
         Assert.Equal(other, sale.OrderIDTextBox.Text)
         sale.Close()
