@@ -25,9 +25,9 @@ Public Class FormBarcodeConfig
             PrintCookComboBox.Items.Add(System.Drawing.Printing.PrinterSettings.InstalledPrinters.Item(i))
         Next
         For i As Integer = 0 To System.Drawing.Printing.PrinterSettings.InstalledPrinters.Count - 1 Step 1
-            ' Substring match with no early exit, so the last installed printer whose name
-            ' contains the saved one is selected; with no match nothing is selected.
-            If System.Drawing.Printing.PrinterSettings.InstalledPrinters.Item(i).Contains(PrinterCookName) = True Then
+            ' Only the installed printer whose name equals the saved one is selected; with no
+            ' match nothing is selected.
+            If String.Equals(System.Drawing.Printing.PrinterSettings.InstalledPrinters.Item(i), PrinterCookName) Then
                 PrintCookComboBox.SelectedIndex = i
             End If
         Next
