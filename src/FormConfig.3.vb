@@ -111,14 +111,13 @@ Partial Public Class FormConfig
             PrintComboBox.SelectedIndex = 0
             PrintCookComboBox.SelectedIndex = 0
 
-            ' Matching uses Contains, and a later match overrides an earlier one. If the saved
-            ' name is "HP" and the printers are "HP A" and "HP B", index 1 is chosen. An empty
-            ' saved name matches every printer, so the last one is selected.
+            ' Matching requires the whole saved name. Without a match, such as an empty saved
+            ' name, the first printer stays selected.
             For i As Integer = 0 To System.Drawing.Printing.PrinterSettings.InstalledPrinters.Count - 1
-                If System.Drawing.Printing.PrinterSettings.InstalledPrinters(i).Contains(PrinterName) Then
+                If System.Drawing.Printing.PrinterSettings.InstalledPrinters(i) = PrinterName Then
                     PrintComboBox.SelectedIndex = i
                 End If
-                If System.Drawing.Printing.PrinterSettings.InstalledPrinters(i).Contains(PrinterCookName) Then
+                If System.Drawing.Printing.PrinterSettings.InstalledPrinters(i) = PrinterCookName Then
                     PrintCookComboBox.SelectedIndex = i
                 End If
             Next i
