@@ -8,6 +8,7 @@ Public Class FormDto
         Try
             Me.ProductsTableAdapter.FillByDto(Me.NorthwindDataSet.Products)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -60,7 +61,7 @@ xy:
                 ' Reload the view chosen by CheckBoxAll; a reload failure is ignored, unlike a
                 ' save failure.
                 If Me.CheckBoxAll.Checked Then '显示全部记录
-                    Me.ProductsTableAdapter.FillTOP200(Me.NorthwindDataSet.Products)
+                    Me.ProductsTableAdapter.Fill(Me.NorthwindDataSet.Products)
                 Else '只显示折扣不为0的
                     Me.ProductsTableAdapter.FillByDto(Me.NorthwindDataSet.Products)
                 End If
@@ -79,7 +80,7 @@ xy:
                 Me.ProductsTableAdapter.FillByDto(Me.NorthwindDataSet.Products) '只显示折扣不为0的
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
