@@ -12,8 +12,8 @@ Public Class FormExportOrders
     ''' </summary>
     Dim strOutputData As String = ""
     ''' <summary>
-    ''' Button2 flips this, so a second press clears it again. Button1_Click reads it but never
-    ''' resets it, so while it stays True each run stops after its first order.
+    ''' Button2 flips this, so a second press clears it again. Button1_Click clears it when a run
+    ''' starts and reads it between orders.
     ''' </summary>
     Public stop_1 As Boolean = False
 
@@ -181,9 +181,9 @@ Public Class FormExportOrders
                         Dim disc_Price_string As String = Orders_ticketDataGridView.Rows(lineCount).Cells("UnitPrice").Value.ToString
                         Dim disc_Price As Double = Orders_ticketDataGridView.Rows(lineCount).Cells("UnitPrice").Value
                         ' This is the unit price after discount, stored back as a string. For
-                        ' example, 10.00 with a 0.2 discount gives 8. The /100*100 leaves the
-                        ' value as it was.
-                        disc_Price_string = disc_Price_string * (1 - discountRate) / 100 * 100
+                        ' example, 10.00 with a 0.2 discount gives 8. The value is rounded to
+                        ' whole cents.
+                        disc_Price_string = Math.Round(CDbl(disc_Price_string) * (1 - discountRate), 2, MidpointRounding.AwayFromZero)
                         ' The name field needs name_length of at least 4, so PrnOneLineWords must
                         ' be at least 9. Otherwise PadRight or Remove throws and the catch below
                         ' ends the item lines.
@@ -197,11 +197,11 @@ Public Class FormExportOrders
                             ' The last 4 characters of the name make room for the percent. A 0.15
                             ' discount gives "-15%" and keeps the field width. A 0.05 discount
                             ' gives "-5%", which is one character shorter.
-                            disc_name = disc_name.Remove(name_length - 4, 4) + "-" + CStr(discountRate * 100) + "%"
+                            disc_name = disc_name.Remove(name_length - 4, 4) + "-" + CStr(Math.Round(discountRate * 100, 2)) + "%"
                         End If
 
                         tmp = disc_Price_string
-                        disc_Price_string = disc_Price_string * disc_quan * (1 - discountRate)
+                        disc_Price_string = Math.Round(CDbl(disc_Price_string) * CDbl(disc_quan), 2, MidpointRounding.AwayFromZero)
                         disc_quan = disc_quan + "x" + tmp
                         ' Quantity and price, such as "2x8", are padded to 8 characters. Longer
                         ' text is not cut, so the columns after it shift right.
@@ -211,9 +211,8 @@ Public Class FormExportOrders
                         strOutputData = strOutputData + disc_name + " " + disc_Price_string + lineBreak
                         Console.WriteLine(disc_name + "   " + disc_Price_string)
                     Catch ex As Exception
-                        ' The first row that fails ends the item lines. The receipt still gets the
-                        ' separator, total and footer.
-                        Exit For
+                        ' A row that fails is left off; the rows after it are still written.
+                        Continue For
                     End Try
                 Next
             Catch ex As Exception
@@ -253,6 +252,8 @@ Public Class FormExportOrders
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ProgressBar1.Visible = True
+        stop_1 = False
+        Dim failCount As Integer = 0
         ' This needs at least one order row, because ProgressBar rejects a Maximum below zero.
         ProgressBar1.Maximum = OrdersDataGridView.RowCount - 1
         Dim l_int_count As Integer
@@ -265,7 +266,7 @@ Public Class FormExportOrders
             ' Moving the current cell makes CurrentRow point at this row. The lookups below read
             ' CurrentRow rather than l_int_count, so this must come first.
             OrdersDataGridView.CurrentCell = OrdersDataGridView.Item(0, l_int_count)
-            ' Any error for one order is swallowed. That order gets no new file and the loop moves
+            ' Any error for one order is counted. That order gets no new file and the loop moves
             ' on to the next.
             Try
                 ' With ClearBeforeFill on, this replaces DataTableA4 with only this order's lines.
@@ -274,10 +275,10 @@ Public Class FormExportOrders
                 DataTableA4TableAdapter.Fill(Me.NorthwindDataSet.DataTableA4, OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("listOrderID").Value)
                 PrintTicketChn()
                 Try
-                    ' A relative path resolves against the process's current directory, which is
-                    ' not necessarily Application.StartupPath.
-                    If My.Computer.FileSystem.DirectoryExists("导出单据") = False Then
-                        My.Computer.FileSystem.CreateDirectory("导出单据")
+                    ' The folder is placed under Application.StartupPath, whatever the process's
+                    ' current directory is.
+                    If My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "\导出单据") = False Then
+                        My.Computer.FileSystem.CreateDirectory(Application.StartupPath & "\导出单据")
                     End If
                 Catch ex As Exception
                 End Try
@@ -285,9 +286,9 @@ Public Class FormExportOrders
                 ' "<OrderID>- Alb <AlbaranID>.txt". For example, order 120 with invoice 45 gives
                 ' "120- Fac 45.txt". A file with the same name is overwritten.
                 If Val(OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("FacturaID").Value.ToString) > 0 Then
-                    My.Computer.FileSystem.WriteAllText("导出单据\" & OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("listOrderID").Value & "- Fac " & OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("FacturaID").Value & ".txt", strOutputData, False)
+                    My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\导出单据\" & OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("listOrderID").Value & "- Fac " & OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("FacturaID").Value & ".txt", strOutputData, False)
                 Else
-                    My.Computer.FileSystem.WriteAllText("导出单据\" & OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("listOrderID").Value & "- Alb " & OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("AlbaranID").Value & ".txt", strOutputData, False)
+                    My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\导出单据\" & OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("listOrderID").Value & "- Alb " & OrdersDataGridView.Rows(OrdersDataGridView.CurrentRow.Index).Cells("AlbaranID").Value & ".txt", strOutputData, False)
                 End If
                 ' DoEvents lets a Button2 click be handled during the loop. The flag is only
                 ' checked after the current order's file is written.
@@ -296,12 +297,17 @@ Public Class FormExportOrders
                     Exit For
                 End If
             Catch ex As Exception
+                failCount += 1
             End Try
         Next
         watch.Stop()
         Try
             ' Elapsed time is shown in minutes. For example, 90000 ms shows as 1.5.
-            MsgBox("导出到文件完成。" & CRLF & "  处理时间: " & CStr(watch.ElapsedMilliseconds / 1000 / 60), MsgBoxStyle.OkOnly)
+            If failCount > 0 Then
+                MsgBox("导出到文件出错: " & CStr(failCount) & CRLF & "  处理时间: " & CStr(watch.ElapsedMilliseconds / 1000 / 60), MsgBoxStyle.OkOnly)
+            Else
+                MsgBox("导出到文件完成。" & CRLF & "  处理时间: " & CStr(watch.ElapsedMilliseconds / 1000 / 60), MsgBoxStyle.OkOnly)
+            End If
             Me.Text = "导出单据"
             ProgressBar1.Visible = False
         Catch ex As Exception

@@ -147,10 +147,15 @@ Public Class ReportTests
     <Fact>
     Public Sub ExportWritesOneReceiptPerFinishedOrderWithItsLines()
         ThreeOrders()
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "evledor-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
+        Dim details As New NorthwindDataSetTableAdapters.Order_DetailsTableAdapter
+        Dim lines As New NorthwindDataSet.Order_DetailsDataTable
+        details.Fill(lines)
+        lines.Select("OrderID = 4")(0)("Discount") = 0.2
+        details.Update(lines)
+        Dim folder As String = Path.Combine(Application.StartupPath, "导出单据")
+        If Directory.Exists(folder) Then Directory.Delete(folder, True)
         Dim before As String = Environment.CurrentDirectory
-        Environment.CurrentDirectory = folder
+        Environment.CurrentDirectory = Path.GetTempPath()
         Try
             Dim f As New FormExportOrders
             f.Show()
@@ -160,11 +165,11 @@ Public Class ReportTests
         Finally
             Environment.CurrentDirectory = before
         End Try
-        Dim files = Directory.GetFiles(Path.Combine(folder, "导出单据")).Select(Function(n) Path.GetFileName(n)).OrderBy(Function(n) n).ToArray()
+        Dim files = Directory.GetFiles(folder).Select(Function(n) Path.GetFileName(n)).OrderBy(Function(n) n).ToArray()
         Assert.Equal({"2- Fac 1.txt", "3- Alb 3.txt", "4- Alb 4.txt"}, files)
-        Dim receipt As String = File.ReadAllText(Path.Combine(folder, "导出单据", "4- Alb 4.txt"))
-        Assert.Contains("Vino", receipt)
-        Assert.Contains(FormatNumber(15, 2) & "  Euros", receipt)
+        Dim receipt As String = File.ReadAllText(Path.Combine(folder, "4- Alb 4.txt"))
+        Assert.Matches("3x4 +Vino +-20% +12" & vbCrLf, receipt)
+        Assert.Contains(FormatNumber(12, 2) & "  Euros", receipt)
         Assert.DoesNotContain("Agua", receipt)
     End Sub
 
