@@ -120,9 +120,16 @@ Public Class FormLogin
             Dim bakFile As Integer
 
             bakFiles = My.Computer.FileSystem.GetFiles(appPath & "\Bakup\", FileIO.SearchOption.SearchTopLevelOnly, "*.bak")
+            Dim bakNames(bakFiles.Count - 1) As String
+            Dim bakTimes(bakFiles.Count - 1) As Date
+            For bakFile = 0 To bakFiles.Count - 1
+                bakNames(bakFile) = bakFiles(bakFile)
+                bakTimes(bakFile) = System.IO.File.GetCreationTime(bakFiles(bakFile))
+            Next
+            System.Array.Sort(bakTimes, bakNames)
             If bakFiles.Count > My.Settings.AutobakNumber Then
                 For bakFile = 0 To bakFiles.Count - My.Settings.AutobakNumber - 1
-                    My.Computer.FileSystem.DeleteFile(bakFiles(bakFile))
+                    My.Computer.FileSystem.DeleteFile(bakNames(bakFile))
                 Next
             End If
         Catch ex As Exception

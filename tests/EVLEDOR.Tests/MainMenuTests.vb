@@ -29,6 +29,24 @@ Public Class MainMenuTests
     End Sub
 
     <Fact>
+    Public Sub LoginDeletesTheOldestBackupsBeyondTheLimit()
+        FreshDatabase()
+        EVLEDOR.My.MySettings.Default.AutobakNumber = 1
+        Dim folder As String = IO.Path.Combine(Application.StartupPath, "Bakup")
+        If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+        IO.Directory.CreateDirectory(folder)
+        For Each name In {"Auto[9-1-2026]8-0-0.bak", "Auto[10-1-2026]8-0-0.bak"}
+            IO.File.WriteAllText(IO.Path.Combine(folder, name), name)
+            Threading.Thread.Sleep(20)
+        Next
+        MessageBoxes.AnswerWith(DialogResult.OK)
+        Dim login As New FormLogin
+        login.Show()
+        Assert.Equal({IO.Path.Combine(folder, "Auto[10-1-2026]8-0-0.bak")}, IO.Directory.GetFiles(folder))
+        login.Close()
+    End Sub
+
+    <Fact>
     Public Sub AUserWithoutRightsFindsTheirItemsDisabled()
         FreshDatabase()
         Dim data As New NorthwindDataSet
