@@ -173,11 +173,12 @@ Public Class FormMain
         'SI EXISTE UNA MESA CON EL CLIENTE.
         Try
             customerIDt = OrderingMainTableAdapter.ScalarQueryOrdringByC_No(TxtBoxInput.Text)
+            If customerIDt = Nothing Then Throw New InvalidOperationException()
             Ordering_customer_id = customerIDt
             FormOrders.Show()
 
         Catch ex As Exception
-            ' The customer lookup runs only if the order query itself threw. If FormOrders.Show
+            ' The customer lookup runs only if the order query threw or found no order. If FormOrders.Show
             ' threw instead, customerIDt is already set and nothing else happens.
             Ordering_customer_id = Nothing
 
