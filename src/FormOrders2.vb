@@ -60,15 +60,11 @@ Public Class FormOrders2
                 If Not (orders2DataTable Is Nothing) Then
                     Me.OrdersTableAdapter.Update(orders2DataTable)
                 End If
-                ' Failures while updating modified orders are swallowed, and the save carries on
-                ' with the details.
-                Try
-                    If Not (orders1DataTable Is Nothing) Then
-                        Me.OrdersTableAdapter.Update(orders1DataTable)
-                    End If
-                Catch ex As Exception
-
-                End Try
+                ' Failures while updating modified orders go to the handler below, which reports
+                ' them and leaves the changes pending.
+                If Not (orders1DataTable Is Nothing) Then
+                    Me.OrdersTableAdapter.Update(orders1DataTable)
+                End If
                 Try
                     If Not (order_DetailsDataTable Is Nothing) Then
                         Me.Order_DetailsTableAdapter.Update(order_DetailsDataTable)
@@ -483,11 +479,11 @@ Public Class FormOrders2
                         Dim strCant As String, strDesc As String, strP_unitar As String
                         strDesc = Order_DetailsDataGridView.Rows(fila).Cells("ProductName_Orders").Value.ToString
                         strCant = Order_DetailsDataGridView.Rows(fila).Cells("Quantity_Orders").Value.ToString
-                        strP_unitar = System.Convert.ToDouble(Order_DetailsDataGridView.Rows(fila).Cells("UnitPrice_Orders").Value.ToString)
+                        strP_unitar = Order_DetailsDataGridView.Rows(fila).Cells("UnitPrice_Orders").Value.ToString
                         PnrText = PnrText & strDesc & "   " & strP_unitar & CRLF
-                        ' After a row fails formatting, a plain line is written and no further
-                        ' rows are printed.
-                        Exit For
+                        ' After a row fails formatting, a plain line is written and the remaining
+                        ' rows are still printed.
+                        Continue For
                     End Try
                 Next
 
@@ -557,9 +553,9 @@ Public Class FormOrders2
                 Dim str_No As String = Ticket_No + " " + OrderIDTextBox.Text
                 ' When an invoice number exists, it replaces the order number on the ticket.
                 If PrintFactura Then str_No = "Factura " + FacturaIDTextBox.Text
-                str_No = str_No.PadRight(PrnOneLineWords - Len(str_No) - Len("Iva Incluido."), " ")
+                str_No = str_No.PadRight(PrnOneLineWords - Len("Iva Incluido."), " ")
                 PnrText = PnrText & ESC & CRLF & ESC & "|N" & ESC & "|bC" & ESC & "|cA" & str_No & "Iva Incluido." & CRLF
-                PnrText = PnrText & ESC & "|N" & LINEAS & CRLF
+                PnrText = PnrText & ESC & "|N" & "".PadRight(PrnOneLineWords, "-") & CRLF
 
                 PnrText = PnrText & ESC & "|bC" & ESC & "|cA" & str1 & CRLF
                 ' The second and third footer lines are printed only when they are set.
@@ -654,11 +650,14 @@ Public Class FormOrders2
         pass_st = InputBox("请输入密码:", "身份管理", "")
         If pass_st = My.Settings.EditPW Then
 
-            ' The current password is offered as the default and is saved to user settings at
-            ' once.
-            My.Settings.EditPW = InputBox("请输入新密码:", "身份管理", My.Settings.EditPW)
-            My.Settings.Save()
-            MsgBox("新密码已经保存！")
+            ' The current password is offered as the default. A new one is saved to user settings
+            ' at once; an empty answer or Cancel keeps the old one.
+            Dim new_pw As String = InputBox("请输入新密码:", "身份管理", My.Settings.EditPW)
+            If new_pw <> "" Then
+                My.Settings.EditPW = new_pw
+                My.Settings.Save()
+                MsgBox("新密码已经保存！")
+            End If
         Else
             MsgBox("密码不正确．")
 
@@ -724,7 +723,7 @@ Public Class FormOrders2
                     End Try
 
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
             End If
             Try

@@ -77,6 +77,8 @@ Public Class FormOrders2Tests
         Assert.Contains("1x2.25", text)
         Assert.Contains("Total     9.25", text)
         Assert.Contains("10.75", text)
+        Dim width As Integer = EVLEDOR.My.MySettings.Default.PrnOneLineWords
+        Assert.Contains("Factura 1".PadRight(width - Len("Iva Incluido.")) & "Iva Incluido." & vbCrLf & Chr(27) & "|N" & New String("-"c, width) & vbCrLf, text)
     End Sub
 
     <Fact>
