@@ -22,7 +22,7 @@ Public Class FormSelectDate
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
