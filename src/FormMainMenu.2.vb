@@ -1,4 +1,0 @@
-Partial Public Class FormMainMenu
-    Inherits System.Windows.Forms.Form
-
-End Class
