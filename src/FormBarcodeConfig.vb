@@ -27,7 +27,7 @@ Public Class FormBarcodeConfig
         For i As Integer = 0 To System.Drawing.Printing.PrinterSettings.InstalledPrinters.Count - 1 Step 1
             ' Only the installed printer whose name equals the saved one is selected; with no
             ' match nothing is selected.
-            If String.Equals(System.Drawing.Printing.PrinterSettings.InstalledPrinters.Item(i), PrinterCookName) Then
+            If System.Drawing.Printing.PrinterSettings.InstalledPrinters.Item(i) = PrinterCookName Then
                 PrintCookComboBox.SelectedIndex = i
             End If
         Next

@@ -183,7 +183,7 @@ Public Class FormExportOrders
                         ' This is the unit price after discount, stored back as a string. For
                         ' example, 10.00 with a 0.2 discount gives 8. The value is rounded to
                         ' whole cents.
-                        disc_Price_string = Math.Round(CDbl(disc_Price_string) * (1 - discountRate), 2, MidpointRounding.AwayFromZero)
+                        disc_Price_string = Math.Round(disc_Price_string * (1 - discountRate), 2, MidpointRounding.AwayFromZero)
                         ' The name field needs name_length of at least 4, so PrnOneLineWords must
                         ' be at least 9. Otherwise PadRight or Remove throws and the catch below
                         ' ends the item lines.
@@ -201,7 +201,7 @@ Public Class FormExportOrders
                         End If
 
                         tmp = disc_Price_string
-                        disc_Price_string = Math.Round(CDbl(disc_Price_string) * CDbl(disc_quan), 2, MidpointRounding.AwayFromZero)
+                        disc_Price_string = Math.Round(disc_Price_string * disc_quan, 2, MidpointRounding.AwayFromZero)
                         disc_quan = disc_quan + "x" + tmp
                         ' Quantity and price, such as "2x8", are padded to 8 characters. Longer
                         ' text is not cut, so the columns after it shift right.
