@@ -127,7 +127,7 @@ Partial Public Class FormOrders
     ''' Repeats the order lookup from Load without the new-order branch, demo limit or status
     ''' locking. It does nothing when no order ID is found.
     ''' </summary>
-    Sub cici()
+    Sub ReloadChosenOrder()
         If Ordering_customer_id <> 0 Then
             LoadOrderID = Ordering_customer_id
         ElseIf FormOrdersList.OrderID <> Nothing Then

@@ -2,7 +2,7 @@ Imports EVLEDOR
 Imports EVLEDOR.NorthwindDataSetTableAdapters
 
 ''' <summary>
-''' The lists and tables of issue 13: held orders, purchase list, vouchers, expenses, users, what customers owe.
+''' Lists and tables: held orders, purchase list, vouchers, expenses, users, what customers owe.
 ''' </summary>
 Public Class OtherFormsTests
 
