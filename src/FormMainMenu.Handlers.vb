@@ -411,6 +411,6 @@ Partial Public Class FormMainMenu
     End Sub
 
     Private Sub DEBUGToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DEBUGToolStripMenuItem.Click
-        Form1.Show()
+        FormPurchaseDebug.Show()
     End Sub
 End Class

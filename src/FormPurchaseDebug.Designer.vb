@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Form1
+Partial Class FormPurchaseDebug
     Inherits System.Windows.Forms.Form
 
     'Form 重写 Dispose，以清理组件列表。
@@ -20,7 +20,7 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormPurchaseDebug))
         Me.NorthwindDataSet = New EVLEDOR.NorthwindDataSet()
         Me.PurchaseBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.PurchaseTableAdapter = New EVLEDOR.NorthwindDataSetTableAdapters.PurchaseTableAdapter()
@@ -470,7 +470,7 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn38.HeaderText = "Tax"
         Me.DataGridViewTextBoxColumn38.Name = "DataGridViewTextBoxColumn38"
         '
-        'Form1
+        'FormPurchaseDebug
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -478,7 +478,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Purchase_DetailsDataGridView)
         Me.Controls.Add(Me.PurchaseDataGridView)
         Me.Controls.Add(Me.PurchaseBindingNavigator)
-        Me.Name = "Form1"
+        Me.Name = "FormPurchaseDebug"
         Me.Text = "Form1"
         CType(Me.NorthwindDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PurchaseBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
