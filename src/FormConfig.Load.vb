@@ -105,10 +105,9 @@ Partial Public Class FormConfig
             My.Settings.ConnectionString = ConnectionStringFront & Me.DBnameTextBox.Text
             My.Settings.Save()
             My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Beep)
+            MsgBox("重新启动程序")
+            Application.Restart()
         End If
-        MsgBox("重新启动程序")
-        ' Application.Restart runs whether or not a file was chosen.
-        Application.Restart()
     End Sub
 
     Public Sub GetSerialPortNames()

@@ -243,12 +243,14 @@ Partial Public Class FormOrders
             If Not (ordersDataTable4 Is Nothing) Then
                 Me.OrdersTableAdapter.Update(ordersDataTable4)
             End If
-            ' A failed header edit is swallowed here, so line items are still written.
+            ' A failed header edit is shown, and every change stays pending for the next save.
             Try
                 If Not (ordersDataTable2 Is Nothing) Then
                     Me.OrdersTableAdapter.Update(ordersDataTable2)
                 End If
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "数据存储出现问题")
+                Exit Sub
             End Try
             Try
                 If Not (order_DetailsDataTable1 Is Nothing) Then
@@ -328,7 +330,7 @@ Partial Public Class FormOrders
             If Not (ordersDataTable2 Is Nothing) Then
                 Me.OrdersTableAdapter.Update(ordersDataTable2)
             End If
-            Me.NorthwindDataSet.AcceptChanges()
+            Me.NorthwindDataSet.Orders.AcceptChanges()
 
         Catch ex As Exception
             FormOrdering.Show()
@@ -378,7 +380,7 @@ Partial Public Class FormOrders
             If Not (order_DetailsDataTable2 Is Nothing) Then
                 Me.Order_DetailsTableAdapter.Update(order_DetailsDataTable2)
             End If
-            Me.NorthwindDataSet.AcceptChanges()
+            Me.NorthwindDataSet.Order_Details.AcceptChanges()
         Catch ex As Exception
             close_nosure = True
             Me.Close()

@@ -172,11 +172,13 @@ Partial Public Class FormPurchase
                 End If
             Catch ex As Exception
                 MsgBox("Update failed [Purchase_Details]更新记录失败  " & ex.Message, MsgBoxStyle.OkOnly, "数据存储出现问题")
+                ' The lines stay pending for the next save.
+                Me.NorthwindDataSet.Purchase.AcceptChanges()
+                Exit Sub
             End Try
 
-            ' Updates ran on copies, so the form's own table is marked unchanged here. This also
-            ' runs after a failed detail update, so those detail changes are no longer pending. If
-            ' an order update throws, this line is skipped and all changes stay pending.
+            ' Updates ran on copies, so the form's own table is marked unchanged here. If an order
+            ' update throws, this line is skipped and all changes stay pending.
             Me.NorthwindDataSet.AcceptChanges()
         Catch ex As Exception
             MsgBox("Update failed [Purchase/Purchase_Details]更新记录失败  " & ex.Message, MsgBoxStyle.OkOnly, "数据存储出现问题")

@@ -10,11 +10,11 @@ Public Class FormSelectDate
                 FormOrdersList.Order_Subtotals_Day_NewTableAdapter.FillBy2Dates(FormOrdersList.NorthwindDataSet.Order_Subtotals_Day_New, DateTimePickerMonthF.Value, DateTimePickerMonthF_end.Value)
             Else
                 ' An empty TextBoxFind picks the status-only query, which ignores both date
-                ' pickers.
+                ' pickers; a customer number keeps that customer's orders between the two dates.
                 If TextBoxFind.Text = "" Then
                     FormOrdersList.Order_Subtotals_Day_NewTableAdapter.FillByStatus(FormOrdersList.NorthwindDataSet.Order_Subtotals_Day_New, Status)
                 Else
-                    FormOrdersList.Order_Subtotals_Day_NewTableAdapter.FillBy2DateStatus(FormOrdersList.NorthwindDataSet.Order_Subtotals_Day_New, DateTimePickerMonthF.Value, DateTimePickerMonthF_end.Value, Status)
+                    FormOrdersList.Order_Subtotals_Day_NewTableAdapter.FillBy2DateStatus(FormOrdersList.NorthwindDataSet.Order_Subtotals_Day_New, DateTimePickerMonthF.Value, DateTimePickerMonthF_end.Value, Status, TextBoxFind.Text)
                 End If
             End If
             ' Reached only if the fill succeeded; otherwise the dialog stays open.

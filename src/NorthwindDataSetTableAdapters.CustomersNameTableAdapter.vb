@@ -818,11 +818,13 @@ Namespace NorthwindDataSetTableAdapters
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT OrderID, OrderDate, Discount, FacturaID, AlbaranID, PayMode, Status, Final, Del, QuantityTotal, "& _ 
                     "CompanyName, CustomerID, Employe, SubTotal FROM [Order Subtotals Day New] WHERE (date(OrderDate) BETWEEN "& _ 
-                    "date(@StartDate) AND date(@EndDate)) AND (Status = @Status) ORDER BY OrderID"
+                    "date(@StartDate) AND date(@EndDate)) AND (Status = @Status) AND (@CustomerID = '' OR CustomerID = @CustomerID) "& _ 
+                    "ORDER BY OrderID"
             Me._commandCollection(1).CommandType = CommandType.Text
             Me._commandCollection(1).Parameters.Add(New SqliteParameter("@StartDate", DbType.DateTime))
             Me._commandCollection(1).Parameters.Add(New SqliteParameter("@EndDate", DbType.DateTime))
             Me._commandCollection(1).Parameters.Add(New SqliteParameter("@Status", DbType.String))
+            Me._commandCollection(1).Parameters.Add(New SqliteParameter("@CustomerID", DbType.String))
             Me._commandCollection(2) = New SqliteCommand
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT OrderID, OrderDate, Discount, FacturaID, AlbaranID, PayMode, Status, Final, Del, QuantityTotal, "& _ 
@@ -885,11 +887,12 @@ Namespace NorthwindDataSetTableAdapters
             Return dataTable
         End Function
         
-        Public Overloads Overridable Function FillBy2DateStatus(ByVal dataTable As NorthwindDataSet.Order_Subtotals_Day_NewDataTable, ByVal StartDate As Date, ByVal EndDate As Date, ByVal Status As String) As Integer
+        Public Overloads Overridable Function FillBy2DateStatus(ByVal dataTable As NorthwindDataSet.Order_Subtotals_Day_NewDataTable, ByVal StartDate As Date, ByVal EndDate As Date, ByVal Status As String, Optional ByVal CustomerID As String = "") As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
             Me.Adapter.SelectCommand.Parameters(0).Value = StartDate
             Me.Adapter.SelectCommand.Parameters(1).Value = EndDate
             Me.Adapter.SelectCommand.Parameters(2).Value = Status
+            Me.Adapter.SelectCommand.Parameters(3).Value = CustomerID
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If

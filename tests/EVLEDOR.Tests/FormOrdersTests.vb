@@ -276,11 +276,41 @@ Public Class FormOrdersTests
         EVLEDOR.My.MySettings.Default.TicketChn = False
         Dim printed As String = IO.Path.Combine(Application.StartupPath, "OPOSPrinter.txt")
         IO.File.Delete(printed)
+        ' 修改 unlocks the lines; a quantity changed before 转为发票 is still saved by 保存.
+        Do While f.Timer1.Enabled
+            Application.DoEvents()
+        Loop
+        Answer("")
+        f.Button10.PerformClick()
+        TypeCell(f.Order_DetailsDataGridView, "Quantity_Orders", 0, "3")
         f.ButtonTFac.PerformClick()
+        f.ButtonSave.PerformClick()
         f.Close()
-        Dim factura As String = "" & SavedOrders()(0)("FacturaID")
+        Dim lines As NorthwindDataSet.Order_DetailsDataTable = Nothing
+        Dim factura As String = "" & SavedOrders(lines)(0)("FacturaID")
         Assert.True(Val(factura) > 0)
         Assert.Contains("Factura " & factura, IO.File.ReadAllText(printed))
+        Assert.Equal(3.0, CDbl(lines.Select("", "Quantity DESC")(0)("Quantity")))
+    End Sub
+
+    <Fact>
+    Public Sub APaymentThatCannotBeSavedIsShownAndMovesNoStock()
+        NewData()
+        Dim f As FormOrders = OpenSale()
+        f.ButtonSave.PerformClick()
+        ' Another till deletes the order meanwhile, so writing the edited header fails.
+        Dim ds As New NorthwindDataSet
+        Dim orders As New OrdersTableAdapter
+        orders.Fill(ds.Orders)
+        ds.Orders.Select("OrderID > 1")(0).Delete()
+        orders.Update(ds.Orders)
+        MessageBoxes.AnswerWith(DialogResult.OK)
+        Pay(f, "25")
+        Assert.Equal(1, MessageBoxes.Texts.Count)
+        Assert.NotNull(f.NorthwindDataSet.Orders.GetChanges())
+        Call New ProductsTableAdapter().Fill(ds.Products)
+        Assert.Equal({0, 0}, ds.Products.Select("", "UserCode").Select(Function(p) CInt(Val("" & p("UnitsInStock")))).ToArray())
+        f.Close()
     End Sub
 
     <Fact>

@@ -79,6 +79,31 @@ Public Class FormPurchaseTests
     End Sub
 
     <Fact>
+    Public Sub ALineThatCannotBeSavedStaysPending()
+        FreshDatabase()
+        AddProducts()
+        Dim f = OpenPurchase()
+        TypeCode(f, "A1")
+        f.ButtonSave.PerformClick()
+        ' Another till deletes the line meanwhile, so writing its new quantity fails.
+        Dim data As New NorthwindDataSet
+        Dim details As New NorthwindDataSetTableAdapters.Purchase_DetailsTableAdapter
+        details.Fill(data.Purchase_Details)
+        data.Purchase_Details(0).Delete()
+        details.Update(data.Purchase_Details)
+        Dim grid = f.Order_DetailsDataGridView
+        grid.CurrentCell = grid.Rows(0).Cells("Quantity")
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = "3"
+        grid.EndEdit()
+        MessageBoxes.AnswerWith(DialogResult.OK)
+        f.ButtonSave.PerformClick()
+        Assert.Equal(1, MessageBoxes.Texts.Count)
+        Assert.NotNull(f.NorthwindDataSet.Purchase_Details.GetChanges())
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub SavedPurchaseReopenedFromTheListShowsItsLinesAndTotal()
         FreshDatabase()
         AddProducts()

@@ -184,6 +184,20 @@ Public Class ReportTests
         dates.DateTimePickerMonthF_end.Value = Day1
         dates.ButtonOrderMonthF.PerformClick()
         Assert.Equal({2, 3}, list.NorthwindDataSet.Order_Subtotals_Day_New.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("OrderID"))).ToArray())
+        ' A status and a customer number: that customer's orders between the two dates.
+        Dim data As New NorthwindDataSet
+        Dim orders As New NorthwindDataSetTableAdapters.OrdersTableAdapter
+        orders.Fill(data.Orders)
+        data.Orders.FindByOrderID(4).CustomerID = "2"
+        orders.Update(data.Orders)
+        dates = Global.EVLEDOR.My.MyProject.Forms.FormSelectDate
+        dates.Show()
+        dates.DateTimePickerMonthF.Value = Day1
+        dates.DateTimePickerMonthF_end.Value = Day2
+        dates.StatusComboBox.Text = "已结账"
+        dates.TextBoxFind.Text = "2"
+        dates.ButtonOrderMonthF.PerformClick()
+        Assert.Equal({4}, list.NorthwindDataSet.Order_Subtotals_Day_New.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("OrderID"))).ToArray())
         list.Close()
     End Sub
 End Class
